@@ -165,14 +165,14 @@ Public Class frm_Alarmas_Ajustes
         End If
 
         If rdMensualFecha.Checked = True Then
-            Texto = My.Resources.StringResources.frm_Alarmas_Ajustes_TEXTO_CadaMes & " " & Day(DateTimePickerAlarma1.Value) & _
+            Texto = My.Resources.StringResources.frm_Alarmas_Ajustes_TEXTO_CadaMes & " " & DateAndTime.Day(DateTimePickerAlarma1.Value) & _
                    " " & My.Resources.StringResources.frm_Alarmas_Ajustes_TEXTO_aLas & " " & DateTimePickerAlarma1.Value.ToShortTimeString()
         End If
 
         If rdAnual.Checked = True Then
             ' The month is shown as a number. For example, 16 March gives the day 16 and the month
             ' 3.
-            Texto = My.Resources.StringResources.frm_Alarmas_Ajustes_TEXTO_CadaDia & " " & Day(DateTimePickerAlarma1.Value) & " " & _
+            Texto = My.Resources.StringResources.frm_Alarmas_Ajustes_TEXTO_CadaDia & " " & DateAndTime.Day(DateTimePickerAlarma1.Value) & " " & _
                     My.Resources.StringResources.frm_Alarmas_Ajustes_TEXTO_DelMes & " " & Month(DateTimePickerAlarma1.Value) & " " & _
                     My.Resources.StringResources.frm_Alarmas_Ajustes_TEXTO_aLas & " " & DateTimePickerAlarma1.Value.ToShortTimeString()
         End If
