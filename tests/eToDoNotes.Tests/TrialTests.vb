@@ -12,9 +12,17 @@ Public Class TrialTests
     End Function
 
     Friend Shared Sub BorrarLicencia()
+        NuevoArranque()
         Registry.CurrentUser.DeleteSubKeyTree("Software\ValtaFen", False)
         Registry.CurrentUser.DeleteSubKeyTree("Software\AppCtrl", False)
     End Sub
+
+    ''' <summary>ComprobarEstado as a start of the program runs it.</summary>
+    Friend Shared Function Arrancar() As clsProteccion.Resultado
+        NuevoArranque()
+        Arrancar = New clsProteccion().ComprobarEstado()
+        NuevoArranque()
+    End Function
 
     Private Shared Sub Guardar(ByVal rama As String, ByVal ParamArray valores() As String)
         Using k As RegistryKey = Registry.CurrentUser.CreateSubKey(rama)
@@ -39,7 +47,7 @@ Public Class TrialTests
         Dim texto As String = ""
         Dim shown = Answering(DialogResult.Cancel, Sub() Forms.frm_eToDo.Show(),
                               Sub(f) If TypeOf f Is frm_Evaluacion Then texto = CType(f, frm_Evaluacion).lblTextoEvaluacion.Text)
-        Run(Sub() Forms.frm_eToDo.Close())
+        CerrarPrincipal()
         Assert.Contains("frm_Evaluacion", shown)
         Assert.Contains(" 15 ", texto)
     End Sub
@@ -47,7 +55,7 @@ Public Class TrialTests
     <Fact>
     Public Sub FirstRunWritesTheEncryptedDateAndBothMarkersThenCountsDown()
         BorrarLicencia()
-        Dim r As clsProteccion.Resultado = New clsProteccion().ComprobarEstado()
+        Dim r As clsProteccion.Resultado = Arrancar()
         Assert.Equal(15, r.DiasRestantes)
         Assert.Equal(-1, r.EnPeriodoPrueba)
         Using k As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\ValtaFen\eToDo Notes")
@@ -59,9 +67,9 @@ Public Class TrialTests
             Assert.Equal("eToDo Notes", Codificar("Decrypt", CStr(k.GetValue("LastConnectedDeviceType"))))
         End Using
         ' A second start on the same day still has 15 days; 4 days later, 11.
-        Assert.Equal(15, New clsProteccion().ComprobarEstado().DiasRestantes)
+        Assert.Equal(15, Arrancar().DiasRestantes)
         GuardarFecha(Date.Now.AddDays(-4))
-        Assert.Equal(11, New clsProteccion().ComprobarEstado().DiasRestantes)
+        Assert.Equal(11, Arrancar().DiasRestantes)
     End Sub
 
     <Fact>
@@ -69,7 +77,7 @@ Public Class TrialTests
         BorrarLicencia()
         GuardarFecha(Date.Now.AddDays(-15))
         GuardarMarcas()
-        Dim r As clsProteccion.Resultado = New clsProteccion().ComprobarEstado()
+        Dim r As clsProteccion.Resultado = Arrancar()
         Assert.Equal(0, r.EnPeriodoPrueba)
         Assert.Equal(eToDo_Notes.My.Resources.StringResources.clsProtección_TEXTO_Periodo_Expirado, r.Mensaje)
         Assert.False(eToDo_Notes.mGlobales.AplicacionRegistrada)
@@ -80,20 +88,20 @@ Public Class TrialTests
         ' 301: the company marker without a date.
         BorrarLicencia()
         GuardarMarcas()
-        Assert.Equal(1, New clsProteccion().ComprobarEstado().EnPeriodoPrueba)
+        Assert.Equal(1, Arrancar().EnPeriodoPrueba)
         ' 303: the flag that 301 left stays on every later start.
-        Dim r As clsProteccion.Resultado = New clsProteccion().ComprobarEstado()
+        Dim r As clsProteccion.Resultado = Arrancar()
         Assert.Equal(3, r.EnPeriodoPrueba)
         Assert.EndsWith("(cod. 303)", r.Mensaje)
         ' 302: a date without the company marker.
         BorrarLicencia()
         GuardarFecha(Date.Now)
-        Assert.Equal(2, New clsProteccion().ComprobarEstado().EnPeriodoPrueba)
+        Assert.Equal(2, Arrancar().EnPeriodoPrueba)
         ' 304: a start date later than today.
         BorrarLicencia()
         GuardarFecha(Date.Now.AddDays(2))
         GuardarMarcas()
-        Assert.Equal(4, New clsProteccion().ComprobarEstado().EnPeriodoPrueba)
+        Assert.Equal(4, Arrancar().EnPeriodoPrueba)
     End Sub
 
     <Fact>
@@ -102,7 +110,7 @@ Public Class TrialTests
         GuardarFecha(Date.Now)
         GuardarMarcas()
         Guardar("Software\ValtaFen\eToDo Notes", "SYSTEM", Codificar("Encrypt", "Ana"), "WindowPlacement", Codificar("Encrypt", "ana@example.com"), "LOCALPATH", Codificar("Encrypt", "0123456789"))
-        Dim r As clsProteccion.Resultado = New clsProteccion().ComprobarEstado()
+        Dim r As clsProteccion.Resultado = Arrancar()
         Assert.Equal(5, r.EnPeriodoPrueba)
         Assert.Equal(eToDo_Notes.My.Resources.StringResources.clsProtección_TEXTO_Clave_de_registro_incorrecta, r.Mensaje)
         Assert.False(eToDo_Notes.mGlobales.AplicacionRegistrada)

@@ -1,6 +1,5 @@
 Imports System.Reflection
 Imports System.Threading
-Imports Microsoft.Win32
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -26,9 +25,6 @@ Friend Module UI
         t.Start()
         ready.WaitOne()
         Host = control
-        ' Windows always has the Run key that frm_eToDo and frm_config write; Mono's registry
-        ' starts empty.
-        Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run").Close()
     End Sub
 
     Public ReadOnly Property Settings As eToDo_Notes.My.MySettings
@@ -37,6 +33,7 @@ Friend Module UI
         End Get
     End Property
 
+    ''' <summary>My.Forms of the forms' thread: read it only inside Run.</summary>
     Public ReadOnly Property Forms As eToDo_Notes.My.MyProject.MyForms
         Get
             Return eToDo_Notes.My.MyProject.Forms
@@ -61,11 +58,13 @@ Friend Module UI
     ''' </summary>
     Public Function Answering(ByVal answer As DialogResult, ByVal action As Action, Optional ByVal inspect As Action(Of Form) = Nothing) As List(Of String)
         Dim shown As New List(Of String)
+        ' A dialog that inspect opens from inside another one is answered by a nested tick.
+        Dim seen As New HashSet(Of Form)
         Run(Sub()
                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
                 AddHandler timer.Tick, Sub()
                                            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                               If f.Modal AndAlso f.Visible Then
+                                               If f.Modal AndAlso f.Visible AndAlso seen.Add(f) Then
                                                    Dim msg As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                                    shown.Add(If(msg Is Nothing, f.Name, CStr(msg.GetValue(f))))
                                                    If inspect IsNot Nothing Then inspect(f)
@@ -83,14 +82,64 @@ Friend Module UI
         Return shown
     End Function
 
-    ''' <summary>Calls a form's own (private) event handler.</summary>
+    ''' <summary>Shows the main window as the program starts it, answering the trial dialog.</summary>
+    Public Function AbrirPrincipal() As frm_eToDo
+        NuevoArranque()
+        Dim principal As frm_eToDo = Nothing
+        Answering(DialogResult.Cancel, Sub()
+                                           principal = Forms.frm_eToDo
+                                           principal.Show()
+                                       End Sub)
+        Return principal
+    End Function
+
+    Public Sub CerrarPrincipal()
+        Run(Sub()
+                ' Mono's NotifyIcon fails to dispose while it is shown, and its finalizer then
+                ' fails at exit, after the display is gone.
+                Forms.frm_eToDo.NotifyIcon1.Visible = False
+                Forms.frm_eToDo.Close()
+            End Sub)
+    End Sub
+
+    ''' <summary>Calls a form's own (private) event handler, or a control's On... method.</summary>
     Public Sub Raise(ByVal target As Object, ByVal handler As String, Optional ByVal e As EventArgs = Nothing)
-        target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, New Object() {target, If(e, EventArgs.Empty)})
+        Dim m As MethodInfo = target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+        ' An On... method takes the event's arguments alone.
+        m.Invoke(target, If(m.GetParameters().Length = 1, New Object() {If(e, EventArgs.Empty)}, New Object() {target, If(e, EventArgs.Empty)}))
     End Sub
 
     Public Function Field(ByVal target As Object, ByVal name As String) As Object
         Dim t As Type = If(TypeOf target Is Type, CType(target, Type), target.GetType())
         Return t.GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.Static).GetValue(If(TypeOf target Is Type, Nothing, target))
+    End Function
+
+    ''' <summary>
+    ''' Mono's registry keeps each key it has opened in memory, and the program leaves some of them
+    ''' open, as a process may. A start of the program is a new process: what was written is saved
+    ''' and nothing is kept.
+    ''' </summary>
+    Public Sub NuevoArranque()
+        Dim handlers As Type = GetType(Microsoft.Win32.Registry).Assembly.GetType("Microsoft.Win32.KeyHandler")
+        Dim flags As BindingFlags = BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public
+        Dim dirs As Hashtable = CType(handlers.GetField("dir_to_handler", flags).GetValue(Nothing), Hashtable)
+        For Each h As Object In dirs.Values
+            handlers.GetMethod("Flush", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(h, Nothing)
+        Next
+        dirs.Clear()
+        CType(handlers.GetField("key_to_handler", flags).GetValue(Nothing), Hashtable).Clear()
+    End Sub
+
+    ''' <summary>What the desktop's handler (tests/xdg-open) was asked to open while action ran.</summary>
+    Public Function Abierto(ByVal action As Action) As String
+        Dim log As String = Environment.GetEnvironmentVariable("HOME") & "/xdg-open.log"
+        IO.File.Delete(log)
+        Run(action)
+        For i As Integer = 1 To 100
+            If IO.File.Exists(log) Then Return IO.File.ReadAllText(log).Trim()
+            Thread.Sleep(50)
+        Next
+        Return Nothing
     End Function
 
     ''' <summary>The notes folder, emptied.</summary>

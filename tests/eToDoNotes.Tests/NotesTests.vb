@@ -1,0 +1,219 @@
+Imports System.IO
+
+''' <summary>Jobs 4 to 10: notes made, saved, loaded, formatted, with images and attachments, deleted.</summary>
+Public Class NotesTests
+
+    Private Shared Function NuevaNota(ByVal principal As frm_eToDo) As frm_Nota
+        Dim nota As frm_Nota = Nothing
+        Run(Sub()
+                ' The toolbar is reached from the tray icon.
+                Raise(principal, "NotifyIcon1_Click")
+                Dim antes As Form() = principal.MdiChildren
+                principal.ToolStripButtonNuevaNota.PerformClick()
+                nota = CType(principal.MdiChildren.Except(antes).Single(), frm_Nota)
+            End Sub)
+        Return nota
+    End Function
+
+    Private Shared Function Archivo(ByVal nombre As String, ByVal contenido As String) As String
+        Dim ruta As String = Path.Combine(Path.GetTempPath(), nombre)
+        File.WriteAllText(ruta, contenido)
+        Return ruta
+    End Function
+
+    Private Shared Sub Soltar(ByVal nota As frm_Nota, ByVal archivo As String)
+        Dim datos As New DataObject(DataFormats.FileDrop, New String() {archivo})
+        Raise(nota, "RichTextBox1_DragDrop", New DragEventArgs(datos, 0, 0, 0, DragDropEffects.Link, DragDropEffects.Link))
+    End Sub
+
+    <Fact>
+    Public Sub ANewNoteTakesTheFirstFreeNumberAndTheConfiguredLook()
+        EmptyDataFolder()
+        Settings.ColorFondoNota = Color.LightBlue
+        Settings.ColorMargenNota = Color.Pink
+        Settings.TamañoNota = New Size(300, 150)
+        Dim principal As frm_eToDo = AbrirPrincipal()
+        Try
+            Dim notas As New List(Of frm_Nota)
+            For i As Integer = 1 To 4
+                notas.Add(NuevaNota(principal))
+            Next
+            Run(Sub() notas(2).Close())
+            Dim nota As frm_Nota = NuevaNota(principal)
+            Assert.Equal(3, CInt(nota.Tag))
+            Assert.True(nota.EnEdicion)
+            Assert.False(nota.RichTextBox1.ReadOnly)
+            Assert.Equal(Color.LightBlue, nota.RichTextBox1.BackColor)
+            Assert.Equal(Color.Pink, nota.BackColor)
+            Assert.Equal(300, nota.Width)
+            Assert.Equal(150 + nota.ToolStripTiposLetras.Height + nota.ToolStripAceptar.Height, nota.Height)
+        Finally
+            CerrarPrincipal()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AceptarSavesTheNoteAndItComesBackAtTheNextStart()
+        Dim ruta As String = EmptyDataFolder()
+        Dim adjunto As String = Archivo("adjunto.txt", "x")
+        Dim principal As frm_eToDo = AbrirPrincipal()
+        Dim nota As frm_Nota = NuevaNota(principal)
+        Run(Sub()
+                nota.RichTextBox1.Text = "Comprar pan"
+                nota.RichTextBox1.BackColor = Color.LightGreen
+                nota.Alarma_Activa = True
+                nota.Alarma_Diaria = True
+                nota.FechaHora = New Date(2026, 1, 2, 9, 30, 0)
+                Soltar(nota, adjunto)
+                nota.ToolStripButtonAceptar.PerformClick()
+            End Sub)
+        Assert.False(nota.EnEdicion)
+        Assert.True(nota.RichTextBox1.ReadOnly)
+        For Each f As String In {"1.ont", "1.xml", "1-attach.xml"}
+            Assert.True(File.Exists(ruta & f), f)
+        Next
+        ' A double-click edits it again.
+        Run(Sub() Raise(nota, "RichTextBox1_DoubleClick"))
+        Assert.True(nota.EnEdicion)
+        Dim tamaño As Size = nota.Size
+        CerrarPrincipal()
+
+        principal = AbrirPrincipal()
+        Try
+            Dim vuelta As frm_Nota = CType(principal.MdiChildren.Single(), frm_Nota)
+            Assert.Equal("1", CStr(vuelta.Tag))
+            Assert.Equal("Comprar pan", vuelta.RichTextBox1.Text.Trim())
+            Assert.Equal(Color.LightGreen.ToArgb, vuelta.RichTextBox1.BackColor.ToArgb)
+            Assert.True(vuelta.Alarma_Activa And vuelta.Alarma_Diaria)
+            Assert.Equal(New Date(2026, 1, 2, 9, 30, 0), vuelta.FechaHora)
+            Assert.Equal(adjunto, CStr(vuelta.SplitContainer1.Panel2.Controls.Cast(Of Control).Single().Tag))
+        Finally
+            CerrarPrincipal()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FormattingCommandsChangeTheSelection()
+        EmptyDataFolder()
+        Dim principal As frm_eToDo = AbrirPrincipal()
+        Try
+            Dim nota As frm_Nota = NuevaNota(principal)
+            Dim rtb As RichTextBox = nota.RichTextBox1
+            Run(Sub()
+                    rtb.Text = "uno dos"
+                    rtb.SelectAll()
+                    nota.ToolStripButtonNegrita.PerformClick()
+                    Assert.True(rtb.SelectionFont.Bold)
+                    nota.ToolStripButtonNegrita.PerformClick()
+                    Assert.False(rtb.SelectionFont.Bold)
+                    nota.ToolStripButtonCursiva.PerformClick()
+                    Assert.True(rtb.SelectionFont.Italic)
+                    nota.ToolStripButtonSubrayado.PerformClick()
+                    Assert.True(rtb.SelectionFont.Underline)
+                    nota.ToolStripButtonTachado.PerformClick()
+                    Assert.True(rtb.SelectionFont.Strikeout)
+                    nota.ToolStripMenuItemCentrar.PerformClick()
+                    Assert.Equal(HorizontalAlignment.Center, rtb.SelectionAlignment)
+                    ' Mono's RichTextBox draws no bullets; the indent is set when they are switched on.
+                    nota.ToolStripMenuItemListaViñetas.PerformClick()
+                    Assert.Equal(10, rtb.BulletIndent)
+                    nota.ZoomToolStripMenuItem.PerformClick()
+                    Assert.True(rtb.ZoomFactor > 1)
+                    nota.RestaurarZoomToolStripMenuItem.PerformClick()
+                    Assert.Equal(1.0F, rtb.ZoomFactor)
+                    rtb.SelectionStart = rtb.TextLength
+                    rtb.SelectedText = " tres"
+                    nota.ToolStripButtonDeshacer.PerformClick()
+                    Assert.Equal("uno dos", rtb.Text)
+                    nota.ToolStripButtonRehacer.PerformClick()
+                    Assert.Equal("uno dos tres", rtb.Text)
+                    Clipboard.Clear()
+                End Sub)
+            ' What is not text is not pasted.
+            Dim shown = Answering(DialogResult.OK, Sub() nota.PegarToolStripMenuItem.PerformClick())
+            Assert.Equal({eToDo_Notes.My.Resources.StringResources.frm_Nota_TEXTO_NoCopiar}, shown)
+            Assert.Equal("uno dos tres", nota.RichTextBox1.Text)
+        Finally
+            CerrarPrincipal()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AnImageIsInsertedAfterTheSizeDialogOrDropped()
+        EmptyDataFolder()
+        Settings.TamañoMaxImagenNota = 200
+        Settings.VerDialogoTamañoImagen = True
+        Dim imagen As String = Path.Combine(Path.GetTempPath(), "grande.png")
+        Using bmp As New Bitmap(400, 100)
+            bmp.Save(imagen, Imaging.ImageFormat.Png)
+        End Using
+        Dim principal As frm_eToDo = AbrirPrincipal()
+        Try
+            Dim nota As frm_Nota = NuevaNota(principal)
+            ' The size chosen in the dialog is the maximum; then the file is asked for.
+            Dim shown = Answering(DialogResult.Cancel, Sub() nota.ToolStripButtonInsertarImagen.PerformClick(),
+                                  Sub(f) If TypeOf f Is frm_DialogoTamañoImagen Then CType(f, frm_DialogoTamañoImagen).rdTamañoImagenPequeño.Checked = True)
+            Assert.Equal("frm_DialogoTamañoImagen", shown(0))
+            Assert.Equal(2, shown.Count)
+            Assert.Equal(50, Settings.TamañoMaxImagenNota)
+            ' A dropped image is no attachment. (Mono's RichTextBox shows no images, and its
+            ' clipboard holds none, so the scaled copy cannot be seen here.)
+            Assert.Empty(Answering(DialogResult.OK, Sub() Soltar(nota, imagen)))
+            Assert.Empty(nota.SplitContainer1.Panel2.Controls)
+        Finally
+            CerrarPrincipal()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AttachmentsAreAddedOnceOpenedAndRemoved()
+        EmptyDataFolder()
+        Dim primero As String = Archivo("primero.txt", "1")
+        Dim segundo As String = Archivo("segundo.txt", "2")
+        Dim principal As frm_eToDo = AbrirPrincipal()
+        Try
+            Dim nota As frm_Nota = NuevaNota(principal)
+            Dim botones As Control.ControlCollection = nota.SplitContainer1.Panel2.Controls
+            Run(Sub()
+                    Soltar(nota, primero)
+                    Soltar(nota, segundo)
+                End Sub)
+            Dim shown = Answering(DialogResult.OK, Sub() Soltar(nota, primero))
+            Assert.Equal({eToDo_Notes.My.Resources.StringResources.frm_Nota_TEXTO_YaExiste}, shown)
+            Assert.Equal(2, botones.Count)
+
+            Assert.Equal(segundo, Abierto(Sub() Raise(botones(1), "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))))
+
+            ' In edit mode the right button's menu removes it, and the next one takes its place.
+            Run(Sub()
+                    Raise(botones(0), "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 1, 1, 0))
+                    nota.EliminarToolStripMenuItem.PerformClick()
+                End Sub)
+            Assert.Equal(segundo, CStr(botones.Cast(Of Control).Single().Tag))
+            Assert.Equal(Point.Empty, botones(0).Location)
+        Finally
+            CerrarPrincipal()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DeletingANoteAfterConfirmationRemovesItsFiles()
+        Dim ruta As String = EmptyDataFolder()
+        Dim principal As frm_eToDo = AbrirPrincipal()
+        Try
+            Dim nota As frm_Nota = NuevaNota(principal)
+            Run(Sub() nota.ToolStripButtonAceptar.PerformClick())
+            Assert.True(File.Exists(ruta & "1.xml"))
+            ' No keeps it.
+            Answering(DialogResult.No, Sub() nota.ToolStripButton1BorrarNota.PerformClick())
+            Assert.True(File.Exists(ruta & "1.ont"))
+            Dim shown = Answering(DialogResult.Yes, Sub() nota.ToolStripButton1BorrarNota.PerformClick())
+            Assert.Equal({eToDo_Notes.My.Resources.StringResources.frm_Nota_TEXTO_Desea_borrar}, shown)
+            Assert.True(nota.IsDisposed)
+        Finally
+            CerrarPrincipal()
+        End Try
+        Assert.Empty(Directory.GetFiles(ruta))
+    End Sub
+
+End Class
