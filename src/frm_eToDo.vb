@@ -450,8 +450,8 @@ Public Class frm_eToDo
     End Sub
 
     Private Sub NotifyIcon1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotifyIcon1.Click
-        Me.Show()
         Me.WindowState = FormWindowState.Normal
+        Me.Show()
         DejarFormVisible = True
     End Sub
 
@@ -492,8 +492,8 @@ Public Class frm_eToDo
         If GetTrayIconRectangle().Contains(MousePosition) Then
             If Me.WindowState = FormWindowState.Minimized Then
                 If My.Settings.MostarAlPasarRaton Then
-                    Me.Show()
                     Me.WindowState = FormWindowState.Normal
+                    Me.Show()
                 End If
             End If
         Else

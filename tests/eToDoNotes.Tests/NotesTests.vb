@@ -3,18 +3,6 @@ Imports System.IO
 ''' <summary>Jobs 4 to 10: notes made, saved, loaded, formatted, with images and attachments, deleted.</summary>
 Public Class NotesTests
 
-    Private Shared Function NuevaNota(ByVal principal As frm_eToDo) As frm_Nota
-        Dim nota As frm_Nota = Nothing
-        Run(Sub()
-                ' The toolbar is reached from the tray icon.
-                Raise(principal, "NotifyIcon1_Click")
-                Dim antes As Form() = principal.MdiChildren
-                principal.ToolStripButtonNuevaNota.PerformClick()
-                nota = CType(principal.MdiChildren.Except(antes).Single(), frm_Nota)
-            End Sub)
-        Return nota
-    End Function
-
     Private Shared Function Archivo(ByVal nombre As String, ByVal contenido As String) As String
         Dim ruta As String = Path.Combine(Path.GetTempPath(), nombre)
         File.WriteAllText(ruta, contenido)

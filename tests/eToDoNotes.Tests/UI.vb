@@ -10,14 +10,20 @@ Imports System.Threading
 Friend Module UI
     Private Host As Control
 
+    ''' <summary>The dialogs shown by the last AbrirPrincipal.</summary>
+    Public Dialogos As List(Of String)
+
     Sub New()
         Dim ready As New ManualResetEvent(False)
         Dim control As Control = Nothing
         ' The thread must not touch this module before its initializer has finished.
         Dim t As New Thread(Sub()
-                                control = New Control
-                                control.CreateControl()
-                                ready.Set()
+                                Try
+                                    control = New Control
+                                    control.CreateControl()
+                                Finally
+                                    ready.Set()
+                                End Try
                                 Application.Run()
                             End Sub)
         t.IsBackground = True
@@ -83,14 +89,27 @@ Friend Module UI
     End Function
 
     ''' <summary>Shows the main window as the program starts it, answering the trial dialog.</summary>
-    Public Function AbrirPrincipal() As frm_eToDo
+    Public Function AbrirPrincipal(Optional ByVal inspect As Action(Of Form) = Nothing) As frm_eToDo
         NuevoArranque()
         Dim principal As frm_eToDo = Nothing
-        Answering(DialogResult.Cancel, Sub()
-                                           principal = Forms.frm_eToDo
-                                           principal.Show()
-                                       End Sub)
+        Dialogos = Answering(DialogResult.Cancel, Sub()
+                                                      principal = Forms.frm_eToDo
+                                                      principal.Show()
+                                                  End Sub, inspect)
         Return principal
+    End Function
+
+''' <summary>A new note, made from the toolbar of the main window opened from the tray.</summary>
+    Public Function NuevaNota(ByVal principal As frm_eToDo) As frm_Nota
+        Dim nota As frm_Nota = Nothing
+        Run(Sub()
+                ' The toolbar is reached from the tray icon.
+                Raise(principal, "NotifyIcon1_Click")
+                Dim antes As Form() = principal.MdiChildren
+                principal.ToolStripButtonNuevaNota.PerformClick()
+                nota = CType(principal.MdiChildren.Except(antes).Single(), frm_Nota)
+            End Sub)
+        Return nota
     End Function
 
     Public Sub CerrarPrincipal()
