@@ -59,12 +59,12 @@ Friend Module UI
     End Sub
 
     ''' <summary>
-    ''' Runs action on the forms' thread. Each modal dialog it opens is handed to inspect, its text
-    ''' recorded (a message box's message, otherwise the form's name), and then closed with answer.
+    ''' Runs action on the forms' thread. Each modal dialog it opens (also from inspect) is handed to
+    ''' inspect, its text recorded (a message box's message, otherwise the form's name), and then
+    ''' closed with answer.
     ''' </summary>
     Public Function Answering(ByVal answer As DialogResult, ByVal action As Action, Optional ByVal inspect As Action(Of Form) = Nothing) As List(Of String)
         Dim shown As New List(Of String)
-        ' A dialog that inspect opens from inside another one is answered by a nested tick.
         Dim seen As New HashSet(Of Form)
         Run(Sub()
                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
@@ -73,8 +73,13 @@ Friend Module UI
                                                If f.Modal AndAlso f.Visible AndAlso seen.Add(f) Then
                                                    Dim msg As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                                    shown.Add(If(msg Is Nothing, f.Name, CStr(msg.GetValue(f))))
-                                                   If inspect IsNot Nothing Then inspect(f)
-                                                   f.DialogResult = answer
+                                                   ' Outside the tick: Mono's timer does not tick again
+                                                   ' while a tick runs, and inspect may open a dialog.
+                                                   Dim dialog As Form = f
+                                                   Host.BeginInvoke(New Action(Sub()
+                                                                                   If inspect IsNot Nothing Then inspect(dialog)
+                                                                                   dialog.DialogResult = answer
+                                                                               End Sub))
                                                End If
                                            Next
                                        End Sub
@@ -114,10 +119,16 @@ Friend Module UI
 
     Public Sub CerrarPrincipal()
         Run(Sub()
-                ' Mono's NotifyIcon fails to dispose while it is shown, and its finalizer then
-                ' fails at exit, after the display is gone.
-                Forms.frm_eToDo.NotifyIcon1.Visible = False
-                Forms.frm_eToDo.Close()
+                Dim principal As frm_eToDo = Forms.frm_eToDo
+                principal.Close()
+                ' Mono's NotifyIcon fails to dispose while it is shown (and closing the minimized
+                ' window shows it), and its finalizer then fails at exit, after the display is gone.
+                principal.NotifyIcon1.Visible = False
+                ' The dialogs go too, before the display does (a form finalized at exit fails).
+                For Each f As FieldInfo In Forms.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+                    Dim dialog As Form = TryCast(f.GetValue(Forms), Form)
+                    If dialog IsNot Nothing Then dialog.Dispose()
+                Next
             End Sub)
     End Sub
 
