@@ -744,7 +744,6 @@ Partial Class frm_config
         '
         'rdIdiomaFrances
         '
-        Me.rdIdiomaFrances.Enabled = False
         Me.rdIdiomaFrances.Image = My.Resources.Resources.fr
         Me.rdIdiomaFrances.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.rdIdiomaFrances.Location = New System.Drawing.Point(11, 109)
@@ -755,7 +754,6 @@ Partial Class frm_config
         Me.rdIdiomaFrances.Text = "Français"
         Me.rdIdiomaFrances.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
         Me.rdIdiomaFrances.UseVisualStyleBackColor = True
-        Me.rdIdiomaFrances.Visible = False
         '
         'rdIdiomaIngles
         '

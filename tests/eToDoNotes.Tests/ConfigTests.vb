@@ -33,6 +33,10 @@ Public Class ConfigTests
             Assert.Equal(Color.Gold, principal.ToolStrip1.BackColor)
             Assert.Equal(Color.Gold, Settings.ColorFondoToolbarPral)
             Assert.Equal(7, Settings.IndiceImagenFondoPral)
+            ' They are kept for the next start.
+            Settings.Reload()
+            Assert.Equal(Color.Gold, Settings.ColorFondoToolbarPral)
+            Assert.Equal(Color.LemonChiffon, Settings.ColorFondoNota)
         Finally
             CerrarPrincipal()
         End Try
