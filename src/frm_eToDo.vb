@@ -55,6 +55,7 @@ Public Class frm_eToDo
     ''' size and location that are not its real ones.
     ''' </summary>
     Private Sub frm_eToDo_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        NotifyIcon1.Visible = False
         If Me.WindowState <> FormWindowState.Minimized Then
             My.Settings.TamañoPantalla = Me.Size
             My.Settings.PosicionPantalla = Me.Location

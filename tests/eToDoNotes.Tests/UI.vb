@@ -119,11 +119,7 @@ Friend Module UI
 
     Public Sub CerrarPrincipal()
         Run(Sub()
-                Dim principal As frm_eToDo = Forms.frm_eToDo
-                principal.Close()
-                ' Mono's NotifyIcon fails to dispose while it is shown (and closing the minimized
-                ' window shows it), and its finalizer then fails at exit, after the display is gone.
-                principal.NotifyIcon1.Visible = False
+                Forms.frm_eToDo.Close()
                 ' The dialogs go too, before the display does (a form finalized at exit fails).
                 For Each f As FieldInfo In Forms.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
                     Dim dialog As Form = TryCast(f.GetValue(Forms), Form)
