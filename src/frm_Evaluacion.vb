@@ -13,8 +13,8 @@ Public Class frm_Evaluacion
 
     Private Sub frm_Evaluacion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Resources.eToDo
-        ' 217 cuts off btnCerrar at y 217; with a message the timer stays off, so 250 reveals
-        ' Cerrar as the way out.
+        ' 217 cuts off btnCerrar at y 217; with a message the timer stays off, so the form grows
+        ' to reveal Cerrar as the way out, whatever the height of the window's frame.
         Me.Height = 217
         If Mensaje = "" Then
             Timer1.Enabled = True
@@ -25,7 +25,7 @@ Public Class frm_Evaluacion
             lblTextoEvaluacion.Text = Mensaje
             lblEspera.Text = ""
             Timer1.Enabled = False
-            Me.Height = 250
+            Me.ClientSize = New Size(Me.ClientSize.Width, btnCerrar.Bottom + 4)
         End If
         ProgressBar1.Maximum = 15
         ProgressBar1.Minimum = 0

@@ -53,6 +53,25 @@ Public Class TrialTests
     End Sub
 
     <Fact>
+    Public Sub AnExpiredTrialShowsItsMessageAndCerrar()
+        BorrarLicencia()
+        GuardarFecha(Date.Now.AddDays(-16))
+        GuardarMarcas()
+        Dim texto As String = "", cerrar As Integer
+        AbrirPrincipal(Sub(f)
+                           If TypeOf f Is frm_Evaluacion Then
+                               Dim ev As frm_Evaluacion = CType(f, frm_Evaluacion)
+                               texto = ev.lblTextoEvaluacion.Text
+                               ' What of Cerrar lies inside the window, in pixels.
+                               cerrar = ev.ClientSize.Height - ev.btnCerrar.Top
+                           End If
+                       End Sub)
+        CerrarPrincipal()
+        Assert.Equal(eToDo_Notes.My.Resources.StringResources.clsProtección_TEXTO_Periodo_Expirado, texto)
+        Assert.True(cerrar >= 10, cerrar.ToString())
+    End Sub
+
+    <Fact>
     Public Sub FirstRunWritesTheEncryptedDateAndBothMarkersThenCountsDown()
         BorrarLicencia()
         Dim r As clsProteccion.Resultado = Arrancar()
