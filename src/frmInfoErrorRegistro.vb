@@ -26,24 +26,24 @@ Public Class frmInfoErrorRegistro
             ' Nombre E introducido
             txtNombreIntroducido.Text = frm_Activar.txtNombre.Text
 
-            ' Clave de Nombre E
-            txtNombreClave.Text = strAux2(2)
-
             ' Dirección Correo E introducido
             txtMailIntroducido.Text = frm_Activar.txtMail.Text
 
-            ' Clave de Dirección Correo E
-            txtMailClave.Text = strAux2(3)
-
             ' ID Procesador introducido
             txtCPUIntroducido.Text = "PRZ" & clsHard.IdCPU()
+
+            ' Clave de Nombre E
+            txtNombreClave.Text = strAux2(2)
+
+            ' Clave de Dirección Correo E
+            txtMailClave.Text = strAux2(3)
 
             ' Clave de ID de Procesador
             txtCPUClave.Text = "PRZ" & strAux2(4)
 
         Catch ex As Exception
-            ' A short key throws on indexing. Fields filled before the failure keep their text,
-            ' and the comparisons below still run.
+            ' A short key throws on indexing. The typed fields are filled first, so they keep
+            ' their text beside the key's empty ones, and the comparisons below still run.
             MsgBox(My.Resources.StringResources.clsProtección_TEXTO_Clave_de_registro_incorrecta, MsgBoxStyle.Critical)
         End Try
 

@@ -55,6 +55,10 @@ Public Class frm_Activar
             lblResultado.Text = My.Resources.StringResources.frm_Activar_TEXTO_La_clave_introducida_incorrecta & vbNewLine & vbNewLine & _
                                 My.Resources.StringResources.frm_Activar_TEXTO_Pongase_en_contacto
             ' The comparison of the key's fields with what was typed, and how to write to sales.
+            ' A comparison still open from an earlier key goes, so that this key's one loads; a
+            ' contact example made anew gets the program's language.
+            frmInfoErrorRegistro.Dispose()
+            clsFunciones.CambiarIdioma(My.Settings.UltimoIdioma)
             frmInfoErrorRegistro.Show()
             frm_EjemploContacto.Show()
         End If

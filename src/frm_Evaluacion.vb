@@ -13,10 +13,13 @@ Public Class frm_Evaluacion
 
     Private Sub frm_Evaluacion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Resources.eToDo
-        ' 217 cuts off btnCerrar at y 217; with a message the timer stays off, so the form grows
-        ' to reveal Cerrar as the way out, whatever the height of the window's frame.
+        ' 217 cuts off btnCerrar at y 217; the height is then fitted to the client area, whatever
+        ' the height of the window's frame: while counting down it ends below Activar and hides
+        ' Cerrar; with a message the timer stays off, so the form grows to reveal Cerrar as the
+        ' way out.
         Me.Height = 217
         If Mensaje = "" Then
+            Me.Height += btnActivar.Bottom + 4 - Me.ClientSize.Height
             Timer1.Enabled = True
             lblTextoEvaluacion.Text = My.Resources.StringResources.frm_Evaluacion_TEXTO_VERSIÓN_DE_EVALUACIÓN & _
                                       vbNewLine & vbNewLine & My.Resources.StringResources.frm_Evaluacion_TEXTO_Quedan & " " & DiasRestantes & " " & My.Resources.StringResources.frm_Evaluacion_TEXTO_días_de_prueba_gratuíta
@@ -25,7 +28,7 @@ Public Class frm_Evaluacion
             lblTextoEvaluacion.Text = Mensaje
             lblEspera.Text = ""
             Timer1.Enabled = False
-            Me.ClientSize = New Size(Me.ClientSize.Width, btnCerrar.Bottom + 4)
+            Me.Height += btnCerrar.Bottom + 4 - Me.ClientSize.Height
         End If
         ProgressBar1.Maximum = 15
         ProgressBar1.Minimum = 0
@@ -38,7 +41,7 @@ Public Class frm_Evaluacion
 
     Private Sub btnRegistrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnComprar.Click
         Me.TopMost = False
-        System.Diagnostics.Process.Start("http://vendor.example/software/eToDo-Notes")
+        Process.Start("http://vendor.example/software/eToDo-Notes")
     End Sub
 
     ''' <summary>

@@ -450,11 +450,10 @@ Public Class frm_Nota
             If ppicture1.Size.Width > My.Settings.TamañoMaxImagenNota Or ppicture1.Size.Height > My.Settings.TamañoMaxImagenNota Then
                 'Se adapta el tamaño de la imagen
                 'Calcula el factor para ajustar el tamaño
-                Dim Factor As Integer
+                Dim Factor As Double
                 If ppicture1.Width > ppicture1.Height Then
-                    ' Factor is an Integer, so the division is rounded. Example: 1200x600 with a
-                    ' maximum of 400 gives Factor 3 and a result of 400x200. Because of the
-                    ' rounding, other sizes end up only near the maximum.
+                    ' Factor is not rounded, so the longer side comes out at the maximum. Example:
+                    ' 900x600 with a maximum of 200 gives Factor 4.5 and a result of 200x133.
                     Factor = ppicture1.Width / My.Settings.TamañoMaxImagenNota
                 Else
                     Factor = ppicture1.Height / My.Settings.TamañoMaxImagenNota
@@ -553,7 +552,7 @@ Public Class frm_Nota
         ' .xml for the properties and -attach.xml for the attachments. DispararAlarma converts it
         ' with CInt, so it must be numeric.
         NombreArchivo = RutaDatos & CStr(Me.Tag) & ".ont"
-        RichTextBox1.SaveFile(NombreArchivo)
+        RichTextBox1.SaveFile(NombreArchivo, RichTextBoxStreamType.RichText)
 
         'Guarda las propiedades de la nota: Color Fondo, Color Margen, Tamaño, Posición
         GuardarPropiedadesNota()
@@ -596,7 +595,7 @@ Public Class frm_Nota
         DatNota.Ancho = Me.Width
         '- SplitContainer1.Panel2.Height: Para corregir el alto de la Nota
         'Ahora Alto es sólo el alot de la Nota, no del attachment
-        DatNota.Alto = Me.Height - SplitContainer1.Panel2.Height
+        DatNota.Alto = Me.Height - Math.Max(0, SplitContainer1.Height - SplitContainer1.SplitterDistance - SplitContainer1.SplitterWidth)
         ' Colors are stored as ARGB integers so that XmlSerializer writes them as plain numbers.
         DatNota.ColorFondoNota = RichTextBox1.BackColor.ToArgb
         DatNota.ColorMargenNota = Me.BackColor.ToArgb
@@ -823,7 +822,7 @@ Public Class frm_Nota
             End If
         Next ctl
         'Redimensiona el tamaño del formulario si es necesario
-        If SplitContainer1.Panel2.Height < Altura + Alto Then
+        If Math.Max(0, SplitContainer1.Height - SplitContainer1.SplitterDistance - SplitContainer1.SplitterWidth) < Altura + Alto Then
             Dim Posicion As Integer
             ' Same rule as in ReorganizarAttach. Remember the splitter before growing the form so
             ' the new height ends up in Panel2 and not in the text area.
@@ -946,16 +945,16 @@ Public Class frm_Nota
         Dim posX As Integer = 0, posY As Integer = 0, Posicion As Integer, Botones As Integer = 0, Ancho As Integer = 80, Alto As Integer = 50
         'Ahora, ubica los botones con la posición que les corresponde según el anterior orden
         'Redimensiona el alto de la Nota (ya que se considera que se le han quitado todos los botones)
-        Me.Height = Me.Height - SplitContainer1.Panel2.Height
+        Me.Height = Me.Height - Math.Max(0, SplitContainer1.Height - SplitContainer1.SplitterDistance - SplitContainer1.SplitterWidth)
         ' Move the splitter to the bottom edge so that Panel2 starts with no height. The loop
         ' below then adds one row at a time. Panel2MinSize is 0, so a collapsed Panel2 is allowed.
-        SplitContainer1.SplitterDistance = SplitContainer1.Height + SplitContainer1.Panel2.Height
+        SplitContainer1.SplitterDistance = SplitContainer1.Height + Math.Max(0, SplitContainer1.Height - SplitContainer1.SplitterDistance - SplitContainer1.SplitterWidth)
         Me.Refresh()
 
         For Each ctl As Control In SplitContainer1.Panel2.Controls
             'Antes de agregar un nuevo botón, comprueba si ha desbordado el Panel2 superando al nuevo control
             'Redimensiona el tamaño del formulario si es necesario
-            If SplitContainer1.Panel2.Height < posY + Alto Then
+            If Math.Max(0, SplitContainer1.Height - SplitContainer1.SplitterDistance - SplitContainer1.SplitterWidth) < posY + Alto Then
                 ' Keep the splitter distance across the height change. That way the extra 50
                 ' pixels go to Panel2, the attach row, and the text area keeps its size.
                 Posicion = SplitContainer1.SplitterDistance
@@ -1139,7 +1138,7 @@ Public Class frm_Nota
         'Pasa el número único identificador de la nota
         frm.NumNota = CInt(Me.Tag)
         'Fija los parámetros de la Alarma: Altura y Ancho respecto de la Nota
-        frm.Alto = Me.Height - SplitContainer1.Panel2.Height + ToolStripBorrarNota.Height
+        frm.Alto = Me.Height - Math.Max(0, SplitContainer1.Height - SplitContainer1.SplitterDistance - SplitContainer1.SplitterWidth) + ToolStripBorrarNota.Height
         frm.Ancho = Me.Width
         'Muestra el Formulario de Alarma
         frm.Show()

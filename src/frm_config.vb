@@ -198,7 +198,7 @@ Public Class frm_config
         End If
         My.Settings.Save()
         'cerramos la nota de ejemplo
-        frm_NotaEjemplo.Close()
+        frm_NotaEjemplo.Dispose()
         ' Hide the dialog first so the restart question appears without it.
         Me.Hide()
 
@@ -407,12 +407,12 @@ Public Class frm_config
     End Sub
 
     ''' <summary>
-    ''' Closing disposes the default instance of frm_NotaEjemplo. The next time it is used, a new
-    ''' one is created.
+    ''' Disposes the default instance of frm_NotaEjemplo. The next time it is used, a new one is
+    ''' created.
     ''' </summary>
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         'cerramos la nota de ejemplo
-        frm_NotaEjemplo.Close()
+        frm_NotaEjemplo.Dispose()
     End Sub
 
     ''' <summary>
@@ -508,6 +508,8 @@ Public Class frm_config
         ' image and path stay in effect.
         My.Settings.ImagenFondoPanelNotas = camino
         My.Settings.Save()
+        ' The custom entry shows it, so the main window keeps it when it repaints its background.
+        cmbImagenFondoPanelNotas.SelectedIndex = 16
         'Enfocando al formPral para que los cursores sigan teniendo la forma esta panhueca
         frm_eToDo.Focus()
         Me.Focus()

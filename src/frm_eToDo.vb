@@ -265,6 +265,7 @@ Public Class frm_eToDo
 
         ' The setting is a percentage, for example 80 gives 0.8.
         Me.Opacity = My.Settings.Opacidad / 100
+        Me.TopMost = My.Settings.Topmost
     End Sub
 
     Private Sub DejarFormVisibleMouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -354,9 +355,11 @@ Public Class frm_eToDo
         My.Settings.PosicionPantalla = Me.Location
         My.Settings.Save()
 
-        ' Minimizing triggers Resize, which hides the window to the tray.
+        ' Minimizing triggers Resize, which hides the window to the tray; where minimizing in code
+        ' raises no Resize (Mono), it is run here.
         If My.Settings.MinimizarAlCerrar Then
             Me.WindowState = FormWindowState.Minimized
+            If Me.Visible Then frm_eToDo_Resize(Me, EventArgs.Empty)
         Else
             Me.Close()
             End
@@ -420,6 +423,8 @@ Public Class frm_eToDo
         ' Both toolbars' heights are added so the text area keeps the configured note size while
         ' editing.
         Nota.Height += Nota.ToolStripTiposLetras.Height + Nota.ToolStripAceptar.Height
+        ' As for a loaded note, the empty attachment row is hidden at the note's size.
+        Nota.SplitContainer1.SplitterDistance = Nota.SplitContainer1.Height
 
         Nota.RichTextBox1.ReadOnly = False
         Nota.RichTextBox1.TabStop = True
@@ -550,6 +555,7 @@ Public Class frm_eToDo
 
     Private Sub OcultarNotasToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OcultarNotasToolStripMenuItem.Click
         Me.WindowState = FormWindowState.Minimized
+        If Me.Visible Then frm_eToDo_Resize(Me, EventArgs.Empty)
     End Sub
 
     Private Sub ContactarConNosotrosToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContactarConNosotrosToolStripMenuItem.Click

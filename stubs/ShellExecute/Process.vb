@@ -15,8 +15,13 @@ Namespace eToDo_Notes
             Try
                 Return System.Diagnostics.Process.Start(fileName)
             Catch ex As Win32Exception
+                ' The shell opens a name that starts with "www." in the browser.
+                If fileName.StartsWith("www.", StringComparison.OrdinalIgnoreCase) Then
+                    fileName = "http://" & fileName
                 ' A path (an address has a scheme) that names nothing stays an error.
-                If Not fileName.Contains(":") AndAlso Not File.Exists(fileName) AndAlso Not Directory.Exists(fileName) Then Throw
+                ElseIf Not fileName.Contains(":") AndAlso Not File.Exists(fileName) AndAlso Not Directory.Exists(fileName) Then
+                    Throw
+                End If
             End Try
             Dim info As New ProcessStartInfo("xdg-open", """" & fileName.Replace("""", "\""") & """")
             info.UseShellExecute = False

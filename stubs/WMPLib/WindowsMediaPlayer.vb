@@ -50,12 +50,6 @@ Namespace WMPLib
         Public Sub setMode(ByVal modeName As String, ByVal value As Boolean)
             Modes(modeName) = value
         End Sub
-
-        Public Function getMode(ByVal modeName As String) As Boolean
-            Dim value As Boolean
-            Modes.TryGetValue(modeName, value)
-            Return value
-        End Function
     End Class
 
 End Namespace

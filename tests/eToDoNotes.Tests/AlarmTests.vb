@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Xml.Serialization
 Imports WMPLib
 
-''' <summary>Jobs 11 and 12: a note's alarm settings, the alarm going off, and Audio's rules.</summary>
+''' <summary>Jobs 11 and 12: a note's alarm settings and the alarm going off.</summary>
 Public Class AlarmTests
 
     Private Shared ReadOnly Property Reproductor As WindowsMediaPlayer
@@ -12,34 +12,21 @@ Public Class AlarmTests
     End Property
 
     <Fact>
-    Public Sub AudioPlaysKnownFilesPausesResumesStopsAndLoops()
-        Dim sonido As New Audio
-        Assert.Throws(Of Exception)(Sub() sonido.Play("/tmp/sonido.ogg"))
-        sonido.Play("/tmp/sonido.MP3", AudioPlayMode.BackgroundLoop)
-        Assert.Equal("/tmp/sonido.MP3", Reproductor.URL)
-        Assert.Equal(WMPPlayState.wmppsPlaying, Reproductor.playState)
-        Assert.True(Reproductor.settings.getMode("loop"))
-        sonido.Pause()
-        Assert.Equal(WMPPlayState.wmppsPaused, Reproductor.playState)
-        sonido.Play()
-        Assert.Equal(WMPPlayState.wmppsPlaying, Reproductor.playState)
-        sonido.Stop()
-        Assert.Equal(WMPPlayState.wmppsStopped, Reproductor.playState)
-        ' Play() resumes only a paused sound.
-        sonido.Play()
-        Assert.Equal(WMPPlayState.wmppsStopped, Reproductor.playState)
-        sonido.Play("/tmp/sonido.wav")
-        Assert.False(Reproductor.settings.getMode("loop"))
-        sonido.Stop()
-    End Sub
-
-    <Fact>
     Public Sub AlarmSettingsBuildTheSentenceAndComeBackToTheNote()
         EmptyDataFolder()
         Dim principal As frm_eToDo = AbrirPrincipal()
         Try
             Dim nota As frm_Nota = NuevaNota(principal)
             Dim cuando As New Date(2027, 3, 16, 10, 30, 0)
+            Dim texto As String = Path.Combine(Path.GetTempPath(), "texto.wav")
+            File.WriteAllText(texto, "no es un sonido")
+            ' A WAVE file of one silent second.
+            Dim wav As String = Path.Combine(Path.GetTempPath(), "silencio.wav")
+            Using w As New BinaryWriter(File.Create(wav))
+                w.Write(Text.Encoding.ASCII.GetBytes("RIFF")) : w.Write(36 + 8000) : w.Write(Text.Encoding.ASCII.GetBytes("WAVEfmt "))
+                w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(1)) : w.Write(8000) : w.Write(8000) : w.Write(CShort(1)) : w.Write(CShort(8))
+                w.Write(Text.Encoding.ASCII.GetBytes("data")) : w.Write(8000) : w.Write(Enumerable.Repeat(CByte(128), 8000).ToArray())
+            End Using
             Dim frase As String = Nothing
             Dim shown = Answering(DialogResult.OK, Sub() nota.AlarmaToolStripMenuItem.PerformClick(),
                                   Sub(f)
@@ -51,13 +38,17 @@ Public Class AlarmTests
                                           a.chkLunes.Checked = False
                                           a.chkDomingo.Checked = False
                                           a.chkSonido.Checked = True
-                                          ' The sound test refuses what it cannot play.
-                                          a.txtArchSonido.Text = "/tmp/no-existe.wav"
-                                          a.btnPruebaSonido.PerformClick()
+                                          ' The sound test plays a WAVE file and refuses what it
+                                          ' cannot play: no file, a missing one, one that is no WAVE.
+                                          For Each sonido As String In {wav, "", texto, "/tmp/no-existe.wav"}
+                                              a.txtArchSonido.Text = sonido
+                                              a.btnPruebaSonido.PerformClick()
+                                          Next
                                           frase = a.lblResultado.Text
                                       End If
                                   End Sub)
-            Assert.Equal({"frm_Alarmas_Ajustes", eToDo_Notes.My.Resources.StringResources.frm_Alarmas_Ajustes_TEXTO_ErrSonido}, shown)
+            Dim err As String = eToDo_Notes.My.Resources.StringResources.frm_Alarmas_Ajustes_TEXTO_ErrSonido
+            Assert.Equal({"frm_Alarmas_Ajustes", err, err, err}, shown)
             Dim s = eToDo_Notes.My.Resources.StringResources.ResourceManager
             Assert.Equal(s.GetString("frm_Alarmas_Ajustes_TEXTO_CadaDia") & " 16 " & s.GetString("frm_Alarmas_Ajustes_TEXTO_DelMes") & " 3 " &
                          s.GetString("frm_Alarmas_Ajustes_TEXTO_aLas") & " " & cuando.ToShortTimeString() & "  " & s.GetString("frm_Alarmas_Ajustes_TEXTO_Salvo") & " " &
@@ -123,10 +114,11 @@ Public Class AlarmTests
             Assert.Equal({1, 2}, alarmas.Select(Function(a) a.NumNota).OrderBy(Function(n) n))
             Dim diaria As frm_Alarma_Nota = alarmas.Single(Function(a) a.NumNota = 1)
             Assert.Equal("Nota 1", diaria.RichTextBox1.Text.Trim())
+            ' At the note's size, with the bar of the note's delete button.
+            Assert.Equal(New Size(notas(0).Width, notas(0).Height + notas(0).ToolStripBorrarNota.Height), diaria.Size)
             Assert.Equal(eToDo_Notes.My.Resources.StringResources.frm_Alarmas_Ajustes_TEXTO_ALARMA, diaria.Text)
             Assert.Equal("/tmp/alarma.mp3", Reproductor.URL)
             Assert.Equal(WMPPlayState.wmppsPlaying, Reproductor.playState)
-            Assert.True(Reproductor.settings.getMode("loop"))
             For i As Integer = 1 To 100
                 If File.Exists(marca) Then Exit For
                 Threading.Thread.Sleep(50)

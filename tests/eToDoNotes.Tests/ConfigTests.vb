@@ -66,9 +66,12 @@ Public Class ConfigTests
 
     <Fact>
     Public Sub NoteSizePresetsAndCustomSizeShowTheSampleNote()
+        EmptyDataFolder()
         Settings.TamañoNota = New Size(200, 100)
         Dim principal As frm_eToDo = AbrirPrincipal()
         Try
+            Dim guardada As frm_Nota = NuevaNota(principal)
+            Run(Sub() guardada.ToolStripButtonAceptar.PerformClick())
             Dim muestra As Size
             Dim padre As Form = Nothing
             Configurar(principal, Sub(c)
@@ -81,11 +84,24 @@ Public Class ConfigTests
             Assert.Equal(New Size(350, 200), muestra)
             Assert.Same(principal, padre)
             Assert.Equal(New Size(500, 200), Settings.TamañoNota)
-            ' The sample note goes with the dialog.
+            ' The sample note goes with the dialog, and the next note takes the next free number.
             Assert.DoesNotContain(principal.MdiChildren, Function(f) TypeOf f Is frm_NotaEjemplo)
+            Assert.Equal(2, CInt(NuevaNota(principal).Tag))
         Finally
             CerrarPrincipal()
         End Try
+    End Sub
+
+    Private Shared Function Controles(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(h) {h}.Concat(Controles(h)))
+    End Function
+
+    ''' <summary>In Mono's file dialog, types the next file's name and presses Open, as a user does.</summary>
+    Private Shared Sub Elegir(ByVal dialogo As Form, ByVal archivos As Queue(Of String))
+        Dim nombre As ComboBox = Controles(dialogo).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+        If nombre Is Nothing Then Exit Sub
+        nombre.Text = archivos.Dequeue()
+        Raise(dialogo.AcceptButton, "OnClick")
     End Sub
 
     <Fact>
@@ -94,29 +110,48 @@ Public Class ConfigTests
         Using bmp As New Bitmap(40, 30)
             bmp.Save(propia, Imaging.ImageFormat.Png)
         End Using
+        Dim texto As String = Path.Combine(Path.GetTempPath(), "texto.png")
+        File.WriteAllText(texto, "no es una imagen")
         Settings.IndiceImagenFondoPral = 0
+        Settings.ImagenFondoPanelNotas = ""
+        Settings.UltimoDirectorioImagenFondo = ""
         Dim principal As frm_eToDo = AbrirPrincipal()
         Try
             Dim s = eToDo_Notes.My.Resources.StringResources.ResourceManager
-            Dim tamaño As Size
-            Dim shown = Configurar(principal, Sub(c)
-                                                  c.cmbImagenFondoPanelNotas.SelectedIndex = 3
-                                                  Assert.Equal(ImageLayout.Tile, Settings.ImagenFondoPanelNotasLayout)
-                                                  Assert.NotNull(principal.BackgroundImage)
-                                                  c.cmbAjusteImagenFondoPanelNotas.Text = s.GetString("frm_Config_TEXTO_Centrar")
-                                                  Assert.Equal(ImageLayout.Center, principal.BackgroundImageLayout)
-                                                  ' The user's own image, then one that is gone.
-                                                  Settings.ImagenFondoPanelNotas = propia
-                                                  c.cmbImagenFondoPanelNotas.SelectedIndex = 16
-                                                  tamaño = principal.BackgroundImage.Size
-                                                  Settings.ImagenFondoPanelNotas = propia & ".no"
-                                                  c.cmbImagenFondoPanelNotas.SelectedIndex = 15
-                                                  c.cmbImagenFondoPanelNotas.SelectedIndex = 16
-                                              End Sub, DialogResult.OK)
-            Assert.Equal(New Size(40, 30), tamaño)
+            ' A file that is no image changes nothing; then the user's own image from the button.
+            Dim archivos As New Queue(Of String)({texto, propia})
+            Dim shown = Answering(DialogResult.OK, Sub() principal.ToolStripButtonConfiguracion.PerformClick(),
+                                  Sub(f)
+                                      If Not TypeOf f Is frm_config Then
+                                          Elegir(f, archivos)
+                                          Exit Sub
+                                      End If
+                                      Dim c As frm_config = CType(f, frm_config)
+                                      c.cmbImagenFondoPanelNotas.SelectedIndex = 3
+                                      Assert.Equal(ImageLayout.Tile, Settings.ImagenFondoPanelNotasLayout)
+                                      Assert.NotNull(principal.BackgroundImage)
+                                      c.cmbAjusteImagenFondoPanelNotas.Text = s.GetString("frm_Config_TEXTO_Centrar")
+                                      Assert.Equal(ImageLayout.Center, principal.BackgroundImageLayout)
+                                      Raise(c, "btnImagenFondoPanelNotas_Click")
+                                      Assert.Equal("", Settings.ImagenFondoPanelNotas)
+                                      Assert.Equal(3, Settings.IndiceImagenFondoPral)
+                                      Raise(c, "btnImagenFondoPanelNotas_Click")
+                                  End Sub)
+            Assert.Contains(s.GetString("frm_Config_TEXTO_No_se_puede_utilizar_el_archivo"), shown)
+            Assert.Equal(propia, Settings.ImagenFondoPanelNotas)
+            Assert.Equal(16, Settings.IndiceImagenFondoPral)
+            ' It stays when the main window repaints its background, with the layout chosen.
+            Run(Sub() Raise(principal, "frm_eToDo_Activated"))
+            Assert.Equal(New Size(40, 30), principal.BackgroundImage.Size)
+            Assert.Equal(ImageLayout.Center, principal.BackgroundImageLayout)
+            ' An own image that is gone.
+            Settings.ImagenFondoPanelNotas = propia & ".no"
+            shown = Configurar(principal, Sub(c)
+                                              c.cmbImagenFondoPanelNotas.SelectedIndex = 15
+                                              c.cmbImagenFondoPanelNotas.SelectedIndex = 16
+                                          End Sub, DialogResult.OK)
             Assert.Equal(s.GetString("frm_Config_TEXTO_La_imagen_de_fondo_ya_no_existe"), shown(1))
             Assert.Equal("", Settings.ImagenFondoPanelNotas)
-            Assert.Equal(16, Settings.IndiceImagenFondoPral)
             Configurar(principal, Sub(c) c.cmbImagenFondoPanelNotas.SelectedIndex = 0)
             Assert.Null(principal.BackgroundImage)
         Finally
@@ -149,16 +184,18 @@ Public Class ConfigTests
 
     <Fact>
     Public Sub AlwaysOnTopAndOpacityApplyToTheMainWindow()
-        Settings.Topmost = True
+        Settings.Topmost = False
         Dim principal As frm_eToDo = AbrirPrincipal()
         Try
+            ' Applied at the start.
+            Assert.False(principal.TopMost)
             Configurar(principal, Sub(c)
-                                      c.chkPorEncima.Checked = False
+                                      c.chkPorEncima.Checked = True
                                       c.TrackBar1.Value = 50
                                       Raise(c, "TrackBar1_Scroll")
                                   End Sub)
-            Assert.False(Settings.Topmost)
-            Assert.False(principal.TopMost)
+            Assert.True(Settings.Topmost)
+            Assert.True(principal.TopMost)
             Assert.Equal(50, Settings.Opacidad)
             Assert.Equal(0.5, principal.Opacity, 2)
         Finally

@@ -37,13 +37,11 @@ Public Class MainWindowTests
                                   End Sub)
                               Return res
                           End Function
-            ' Minimizing hides it. (Windows raises Resize when a window is minimized; Mono
-            ' under X does not, so the tests raise it.)
+            ' Minimizing hides it.
             Dim minimizar = Sub(accion As Action)
                                 Run(Sub()
                                         accion()
                                         Assert.Equal(FormWindowState.Minimized, principal.WindowState)
-                                        Raise(principal, "frm_eToDo_Resize")
                                     End Sub)
                                 Assert.False(visible())
                             End Sub
@@ -76,6 +74,8 @@ Public Class MainWindowTests
             Assert.Equal(230, principal.Width)
             Assert.Equal(principal.Size, Settings.TamañoPantalla)
             minimizar(Sub() principal.OcultarNotasToolStripMenuItem.PerformClick())
+            Run(Sub() Raise(principal, "NotifyIcon1_Click"))
+            Assert.True(visible())
         Finally
             CerrarPrincipal()
         End Try
@@ -83,7 +83,6 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub AboutShowsTheEvaluationTextAndItsLinks()
-        TrialTests.BorrarLicencia()
         Dim principal As frm_eToDo = AbrirPrincipal()
         Try
             Dim acerca As frm_AcercaDe = Nothing
@@ -111,6 +110,11 @@ Public Class MainWindowTests
             Assert.Equal("http://software-vendor.example/software/etodo-notes-faqs", Abierto(Sub() principal.PreguntasFrecuentesToolStripMenuItem.PerformClick()))
             Dim nota As frm_Nota = NuevaNota(principal)
             Assert.Equal("http://example.org/a#b", Abierto(Sub() Raise(nota, "RichTextBox1_LinkClicked", New LinkClickedEventArgs("http://example.org/a#b"))))
+            ' A www name is a web address; a missing file is not opened.
+            Assert.Equal("http://www.example.com/b", Abierto(Sub() Raise(nota, "RichTextBox1_LinkClicked", New LinkClickedEventArgs("www.example.com/b"))))
+            Dim shown = Answering(DialogResult.OK, Sub() Raise(nota, "RichTextBox1_LinkClicked", New LinkClickedEventArgs("no-existe.txt")))
+            Assert.Single(shown)
+            Assert.Contains("no-existe.txt", shown(0))
         Finally
             CerrarPrincipal()
         End Try

@@ -9,6 +9,12 @@ Public Class NotesTests
         Return ruta
     End Function
 
+    ''' <summary>Lets the display's answers to the last changes arrive, as between a user's clicks.</summary>
+    Private Shared Sub Esperar()
+        Threading.Thread.Sleep(300)
+        Run(Sub() Application.DoEvents())
+    End Sub
+
     Private Shared Sub Soltar(ByVal nota As frm_Nota, ByVal archivo As String)
         Dim datos As New DataObject(DataFormats.FileDrop, New String() {archivo})
         Raise(nota, "RichTextBox1_DragDrop", New DragEventArgs(datos, 0, 0, 0, DragDropEffects.Link, DragDropEffects.Link))
@@ -44,25 +50,31 @@ Public Class NotesTests
     Public Sub AceptarSavesTheNoteAndItComesBackAtTheNextStart()
         Dim ruta As String = EmptyDataFolder()
         Dim adjunto As String = Archivo("adjunto.txt", "x")
+        Settings.TamañoNota = New Size(300, 150)
         Dim principal As frm_eToDo = AbrirPrincipal()
         Dim nota As frm_Nota = NuevaNota(principal)
         Run(Sub()
                 nota.RichTextBox1.Text = "Comprar pan"
+                nota.RichTextBox1.SelectAll()
+                nota.ToolStripButtonNegrita.PerformClick()
                 nota.RichTextBox1.BackColor = Color.LightGreen
                 nota.Alarma_Activa = True
                 nota.Alarma_Diaria = True
                 nota.FechaHora = New Date(2026, 1, 2, 9, 30, 0)
                 Soltar(nota, adjunto)
-                nota.ToolStripButtonAceptar.PerformClick()
             End Sub)
+        Esperar()
+        Run(Sub() nota.ToolStripButtonAceptar.PerformClick())
+        Esperar()
         Assert.False(nota.EnEdicion)
         Assert.True(nota.RichTextBox1.ReadOnly)
         For Each f As String In {"1.ont", "1.xml", "1-attach.xml"}
             Assert.True(File.Exists(ruta & f), f)
         Next
-        ' A double-click edits it again.
-        Run(Sub() Raise(nota, "RichTextBox1_DoubleClick"))
-        Assert.True(nota.EnEdicion)
+        ' The text is kept as rich text, with its style.
+        Dim rtf As String = File.ReadAllText(ruta & "1.ont")
+        Assert.StartsWith("{\rtf", rtf)
+        Assert.Contains("\b ", rtf)
         Dim tamaño As Size = nota.Size
         CerrarPrincipal()
 
@@ -71,10 +83,14 @@ Public Class NotesTests
             Dim vuelta As frm_Nota = CType(principal.MdiChildren.Single(), frm_Nota)
             Assert.Equal("1", CStr(vuelta.Tag))
             Assert.Equal("Comprar pan", vuelta.RichTextBox1.Text.Trim())
+            Assert.Equal(tamaño, vuelta.Size)
             Assert.Equal(Color.LightGreen.ToArgb, vuelta.RichTextBox1.BackColor.ToArgb)
             Assert.True(vuelta.Alarma_Activa And vuelta.Alarma_Diaria)
             Assert.Equal(New Date(2026, 1, 2, 9, 30, 0), vuelta.FechaHora)
             Assert.Equal(adjunto, CStr(vuelta.SplitContainer1.Panel2.Controls.Cast(Of Control).Single().Tag))
+            ' A double-click edits it again.
+            Run(Sub() Raise(vuelta, "RichTextBox1_DoubleClick"))
+            Assert.True(vuelta.EnEdicion)
         Finally
             CerrarPrincipal()
         End Try
@@ -144,9 +160,22 @@ Public Class NotesTests
             Assert.Equal("frm_DialogoTamañoImagen", shown(0))
             Assert.Equal(2, shown.Count)
             Assert.Equal(50, Settings.TamañoMaxImagenNota)
-            ' A dropped image is no attachment. (Mono's RichTextBox shows no images, and its
-            ' clipboard holds none, so the scaled copy cannot be seen here.)
-            Assert.Empty(Answering(DialogResult.OK, Sub() Soltar(nota, imagen)))
+            ' A dropped image is no attachment. It is pasted through the clipboard, scaled down
+            ' to the maximum on its longer side. (Mono's RichTextBox refuses the bitmap, so it
+            ' cannot be seen in the note here.)
+            Settings.TamañoMaxImagenNota = 200
+            Dim tamaños As New List(Of Size)
+            For Each tamaño As Size In {New Size(900, 600), New Size(100, 250)}
+                Using bmp As New Bitmap(tamaño.Width, tamaño.Height)
+                    bmp.Save(imagen, Imaging.ImageFormat.Png)
+                End Using
+                Assert.Empty(Answering(DialogResult.OK, Sub() Soltar(nota, imagen)))
+                ' Mono's clipboard does not hand a bitmap back (Clipboard.GetImage is Nothing); it is
+                ' read where Mono's X11 driver keeps it.
+                Dim portapapeles As Object = Field(GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11"), "Clipboard")
+                tamaños.Add(CType(Field(portapapeles, "image_source"), Image).Size)
+            Next
+            Assert.Equal({New Size(200, 133), New Size(80, 200)}, tamaños)
             Assert.Empty(nota.SplitContainer1.Panel2.Controls)
         Finally
             CerrarPrincipal()
@@ -156,29 +185,40 @@ Public Class NotesTests
     <Fact>
     Public Sub AttachmentsAreAddedOnceOpenedAndRemoved()
         EmptyDataFolder()
+        Settings.TamañoNota = New Size(200, 100)
         Dim primero As String = Archivo("primero.txt", "1")
         Dim segundo As String = Archivo("segundo.txt", "2")
+        Dim tercero As String = Archivo("tercero.txt", "3")
         Dim principal As frm_eToDo = AbrirPrincipal()
         Try
             Dim nota As frm_Nota = NuevaNota(principal)
             Dim botones As Control.ControlCollection = nota.SplitContainer1.Panel2.Controls
+            ' Two buttons make one row of 50 px; the third starts a second row.
+            Dim altos As New List(Of Integer)
             Run(Sub()
-                    Soltar(nota, primero)
-                    Soltar(nota, segundo)
+                    altos.Add(nota.Height)
+                    For Each archivo As String In {primero, segundo, tercero}
+                        Soltar(nota, archivo)
+                        altos.Add(nota.Height)
+                    Next
                 End Sub)
+            Assert.Equal({altos(0), altos(0) + 50, altos(0) + 50, altos(0) + 100}, altos)
+            Assert.Equal(New Point(0, 50), botones(2).Location)
             Dim shown = Answering(DialogResult.OK, Sub() Soltar(nota, primero))
             Assert.Equal({eToDo_Notes.My.Resources.StringResources.frm_Nota_TEXTO_YaExiste}, shown)
-            Assert.Equal(2, botones.Count)
+            Assert.Equal(3, botones.Count)
 
             Assert.Equal(segundo, Abierto(Sub() Raise(botones(1), "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))))
 
-            ' In edit mode the right button's menu removes it, and the next one takes its place.
+            ' In edit mode the right button's menu removes it, and the next ones take its place
+            ' in one row.
             Run(Sub()
                     Raise(botones(0), "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 1, 1, 0))
                     nota.EliminarToolStripMenuItem.PerformClick()
                 End Sub)
-            Assert.Equal(segundo, CStr(botones.Cast(Of Control).Single().Tag))
-            Assert.Equal(Point.Empty, botones(0).Location)
+            Assert.Equal({segundo, tercero}, botones.Cast(Of Control).Select(Function(b) CStr(b.Tag)))
+            Assert.Equal({Point.Empty, New Point(80, 0)}, botones.Cast(Of Control).Select(Function(b) b.Location))
+            Assert.Equal(altos(0) + 50, nota.Height)
         Finally
             CerrarPrincipal()
         End Try

@@ -40,43 +40,35 @@ Public Class TrialTests
         Guardar("Software\AppCtrl\ctrl1", "SYSTEM", Codificar("Encrypt", "ValtaFen"), "LastConnectedDeviceType", Codificar("Encrypt", "eToDo Notes"))
     End Sub
 
-    <Fact>
-    Public Sub StartShowsTheTrialDialogWithTheDaysLeft()
-        BorrarLicencia()
+    ''' <summary>
+    ''' A start as the program runs it: the trial dialog, the height of its client area, and the
+    ''' address its Buy button hands to the desktop.
+    ''' </summary>
+    Private Shared Function Evaluacion(ByRef dentro As Integer, ByRef comprar As String) As frm_Evaluacion
+        Dim ev As frm_Evaluacion = Nothing, alto As Integer, direccion As String = Nothing
         Settings.NoMostrarAyudaWin7 = True
-        Dim texto As String = ""
-        Dim shown = Answering(DialogResult.Cancel, Sub() Forms.frm_eToDo.Show(),
-                              Sub(f) If TypeOf f Is frm_Evaluacion Then texto = CType(f, frm_Evaluacion).lblTextoEvaluacion.Text)
+        Answering(DialogResult.Cancel, Sub() Forms.frm_eToDo.Show(),
+                  Sub(f)
+                      If Not TypeOf f Is frm_Evaluacion Then Exit Sub
+                      ev = CType(f, frm_Evaluacion)
+                      alto = ev.ClientSize.Height
+                      direccion = Abierto(Sub() ev.btnComprar.PerformClick())
+                  End Sub)
         CerrarPrincipal()
-        Assert.Contains("frm_Evaluacion", shown)
-        Assert.Contains(" 15 ", texto)
-    End Sub
+        dentro = alto
+        comprar = direccion
+        Return ev
+    End Function
 
     <Fact>
-    Public Sub AnExpiredTrialShowsItsMessageAndCerrar()
+    Public Sub FirstRunShowsFifteenDaysWritesTheEncryptedDateAndBothMarkersThenCountsDown()
         BorrarLicencia()
-        GuardarFecha(Date.Now.AddDays(-16))
-        GuardarMarcas()
-        Dim texto As String = "", cerrar As Integer
-        AbrirPrincipal(Sub(f)
-                           If TypeOf f Is frm_Evaluacion Then
-                               Dim ev As frm_Evaluacion = CType(f, frm_Evaluacion)
-                               texto = ev.lblTextoEvaluacion.Text
-                               ' What of Cerrar lies inside the window, in pixels.
-                               cerrar = ev.ClientSize.Height - ev.btnCerrar.Top
-                           End If
-                       End Sub)
-        CerrarPrincipal()
-        Assert.Equal(eToDo_Notes.My.Resources.StringResources.clsProtección_TEXTO_Periodo_Expirado, texto)
-        Assert.True(cerrar >= 10, cerrar.ToString())
-    End Sub
-
-    <Fact>
-    Public Sub FirstRunWritesTheEncryptedDateAndBothMarkersThenCountsDown()
-        BorrarLicencia()
-        Dim r As clsProteccion.Resultado = Arrancar()
-        Assert.Equal(15, r.DiasRestantes)
-        Assert.Equal(-1, r.EnPeriodoPrueba)
+        Dim dentro As Integer, comprar As String = Nothing
+        Dim ev As frm_Evaluacion = Evaluacion(dentro, comprar)
+        Assert.Contains(" 15 ", ev.lblTextoEvaluacion.Text)
+        ' Buy and Activar are whole inside the window; Cerrar is hidden below it.
+        Assert.InRange(dentro, ev.btnActivar.Bottom, ev.btnCerrar.Top)
+        Assert.Equal("http://vendor.example/software/eToDo-Notes", comprar)
         Using k As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\ValtaFen\eToDo Notes")
             Assert.Equal(Date.Now.Day.ToString, Codificar("Decrypt", CStr(k.GetValue("Options"))))
             Assert.NotEqual(Date.Now.Year.ToString, CStr(k.GetValue("GUID")))
@@ -86,20 +78,24 @@ Public Class TrialTests
             Assert.Equal("eToDo Notes", Codificar("Decrypt", CStr(k.GetValue("LastConnectedDeviceType"))))
         End Using
         ' A second start on the same day still has 15 days; 4 days later, 11.
-        Assert.Equal(15, Arrancar().DiasRestantes)
+        Dim r As clsProteccion.Resultado = Arrancar()
+        Assert.Equal(15, r.DiasRestantes)
+        Assert.Equal(-1, r.EnPeriodoPrueba)
         GuardarFecha(Date.Now.AddDays(-4))
         Assert.Equal(11, Arrancar().DiasRestantes)
     End Sub
 
     <Fact>
-    Public Sub FifteenDaysExpireTheTrial()
+    Public Sub FifteenDaysExpireTheTrialAndCerrarIsTheWayOut()
         BorrarLicencia()
         GuardarFecha(Date.Now.AddDays(-15))
         GuardarMarcas()
-        Dim r As clsProteccion.Resultado = Arrancar()
-        Assert.Equal(0, r.EnPeriodoPrueba)
-        Assert.Equal(eToDo_Notes.My.Resources.StringResources.clsProtección_TEXTO_Periodo_Expirado, r.Mensaje)
+        Dim dentro As Integer, comprar As String = Nothing
+        Dim ev As frm_Evaluacion = Evaluacion(dentro, comprar)
+        Assert.Equal(eToDo_Notes.My.Resources.StringResources.clsProtección_TEXTO_Periodo_Expirado, ev.lblTextoEvaluacion.Text)
         Assert.False(eToDo_Notes.mGlobales.AplicacionRegistrada)
+        ' The whole of Cerrar lies inside the window.
+        Assert.True(dentro >= ev.btnCerrar.Bottom, dentro & " < " & ev.btnCerrar.Bottom)
     End Sub
 
     <Fact>

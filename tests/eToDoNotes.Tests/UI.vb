@@ -93,9 +93,12 @@ Friend Module UI
         Return shown
     End Function
 
-    ''' <summary>Shows the main window as the program starts it, answering the trial dialog.</summary>
+    ''' <summary>
+    ''' Shows the main window as the program starts it on a fresh trial (TrialTests alone make it
+    ''' expire), answering the trial dialog.
+    ''' </summary>
     Public Function AbrirPrincipal(Optional ByVal inspect As Action(Of Form) = Nothing) As frm_eToDo
-        NuevoArranque()
+        TrialTests.BorrarLicencia()
         Dim principal As frm_eToDo = Nothing
         Dialogos = Answering(DialogResult.Cancel, Sub()
                                                       principal = Forms.frm_eToDo
