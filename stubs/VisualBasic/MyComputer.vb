@@ -20,7 +20,6 @@ Namespace My
         Inherits Microsoft.VisualBasic.Devices.Audio
 
         Public Shadows Sub Play(ByVal location As String, ByVal playMode As AudioPlayMode)
-            If String.IsNullOrEmpty(location) Then Throw New ArgumentNullException("location")
             Dim header(11) As Byte
             Using sound As New System.IO.FileStream(location, System.IO.FileMode.Open, System.IO.FileAccess.Read)
                 If sound.Read(header, 0, 12) < 12 OrElse System.Text.Encoding.ASCII.GetString(header, 0, 4) <> "RIFF" OrElse
