@@ -48,6 +48,8 @@ Public Class frm_Evaluacion
     ''' End stops the whole process without raising FormClosing.
     ''' </summary>
     Private Sub btnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCerrar.Click
+        ' Under Mono a tray icon still shown at exit hangs the process.
+        frm_eToDo.NotifyIcon1.Visible = False
         End
     End Sub
 

@@ -148,6 +148,7 @@ Public Class frm_eToDo
                 System.IO.Directory.CreateDirectory(RutaDatos)
             Catch ex As Exception
                 MsgBox(My.Resources.StringResources.frm_eToDo_TEXTO_No_se_puede_acceder_a_la_ruta & vbNewLine & My.Resources.StringResources.frm_eToDo_TEXTO_El_programa_no_puede, MsgBoxStyle.Critical)
+                NotifyIcon1.Visible = False
                 End
             End Try
         End If
