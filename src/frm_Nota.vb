@@ -585,6 +585,16 @@ Public Class frm_Nota
         End If
     End Sub
 
+    ''' <summary>
+    ''' The attachment row's height, read from the splitter: Mono keeps Panel2's old height when
+    ''' the splitter hides it, where Windows gives 0.
+    ''' </summary>
+    Private ReadOnly Property AltoAttach() As Integer
+        Get
+            Return Math.Max(0, SplitContainer1.Height - SplitContainer1.SplitterDistance - SplitContainer1.SplitterWidth)
+        End Get
+    End Property
+
     Private Sub GuardarPropiedadesNota()
         Dim DatNota As New PropiedadesNota
         Dim Filewrite As System.IO.StreamWriter
@@ -595,7 +605,7 @@ Public Class frm_Nota
         DatNota.Ancho = Me.Width
         '- SplitContainer1.Panel2.Height: Para corregir el alto de la Nota
         'Ahora Alto es sólo el alot de la Nota, no del attachment
-        DatNota.Alto = Me.Height - Math.Max(0, SplitContainer1.Height - SplitContainer1.SplitterDistance - SplitContainer1.SplitterWidth)
+        DatNota.Alto = Me.Height - AltoAttach
         ' Colors are stored as ARGB integers so that XmlSerializer writes them as plain numbers.
         DatNota.ColorFondoNota = RichTextBox1.BackColor.ToArgb
         DatNota.ColorMargenNota = Me.BackColor.ToArgb
@@ -822,7 +832,7 @@ Public Class frm_Nota
             End If
         Next ctl
         'Redimensiona el tamaño del formulario si es necesario
-        If Math.Max(0, SplitContainer1.Height - SplitContainer1.SplitterDistance - SplitContainer1.SplitterWidth) < Altura + Alto Then
+        If AltoAttach < Altura + Alto Then
             Dim Posicion As Integer
             ' Same rule as in ReorganizarAttach. Remember the splitter before growing the form so
             ' the new height ends up in Panel2 and not in the text area.
@@ -945,16 +955,16 @@ Public Class frm_Nota
         Dim posX As Integer = 0, posY As Integer = 0, Posicion As Integer, Botones As Integer = 0, Ancho As Integer = 80, Alto As Integer = 50
         'Ahora, ubica los botones con la posición que les corresponde según el anterior orden
         'Redimensiona el alto de la Nota (ya que se considera que se le han quitado todos los botones)
-        Me.Height = Me.Height - Math.Max(0, SplitContainer1.Height - SplitContainer1.SplitterDistance - SplitContainer1.SplitterWidth)
+        Me.Height = Me.Height - AltoAttach
         ' Move the splitter to the bottom edge so that Panel2 starts with no height. The loop
         ' below then adds one row at a time. Panel2MinSize is 0, so a collapsed Panel2 is allowed.
-        SplitContainer1.SplitterDistance = SplitContainer1.Height + Math.Max(0, SplitContainer1.Height - SplitContainer1.SplitterDistance - SplitContainer1.SplitterWidth)
+        SplitContainer1.SplitterDistance = SplitContainer1.Height + AltoAttach
         Me.Refresh()
 
         For Each ctl As Control In SplitContainer1.Panel2.Controls
             'Antes de agregar un nuevo botón, comprueba si ha desbordado el Panel2 superando al nuevo control
             'Redimensiona el tamaño del formulario si es necesario
-            If Math.Max(0, SplitContainer1.Height - SplitContainer1.SplitterDistance - SplitContainer1.SplitterWidth) < posY + Alto Then
+            If AltoAttach < posY + Alto Then
                 ' Keep the splitter distance across the height change. That way the extra 50
                 ' pixels go to Panel2, the attach row, and the text area keeps its size.
                 Posicion = SplitContainer1.SplitterDistance
@@ -1138,7 +1148,7 @@ Public Class frm_Nota
         'Pasa el número único identificador de la nota
         frm.NumNota = CInt(Me.Tag)
         'Fija los parámetros de la Alarma: Altura y Ancho respecto de la Nota
-        frm.Alto = Me.Height - Math.Max(0, SplitContainer1.Height - SplitContainer1.SplitterDistance - SplitContainer1.SplitterWidth) + ToolStripBorrarNota.Height
+        frm.Alto = Me.Height - AltoAttach + ToolStripBorrarNota.Height
         frm.Ancho = Me.Width
         'Muestra el Formulario de Alarma
         frm.Show()
