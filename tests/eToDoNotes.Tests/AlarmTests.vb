@@ -70,14 +70,15 @@ Public Class AlarmTests
         File.Delete(marca)
         File.WriteAllText(programa, "#!/bin/sh" & vbLf & "touch " & marca & vbLf)
         Diagnostics.Process.Start("chmod", "+x " & programa).WaitForExit()
-        ' The alarms are for the next minute; they go off at its second 0.
-        Dim cuando As Date = Date.Now.AddMinutes(1).AddSeconds(-Date.Now.Second).AddMilliseconds(-Date.Now.Millisecond)
         Dim principal As frm_eToDo = AbrirPrincipal()
         Try
             Dim notas As New List(Of frm_Nota)
             For i As Integer = 1 To 3
                 notas.Add(NuevaNota(principal))
             Next
+            ' The alarms go off at second 0 of the first minute at least 10 s away, past setting and saving them.
+            Dim pronto As Date = Date.Now.AddSeconds(10)
+            Dim cuando As New Date(((pronto.Ticks + TimeSpan.TicksPerMinute - 1) \ TimeSpan.TicksPerMinute) * TimeSpan.TicksPerMinute, DateTimeKind.Local)
             Run(Sub()
                     For Each n As frm_Nota In notas
                         n.tmrAlarma.Enabled = False
