@@ -9,6 +9,7 @@ Public Class frm_Nota
     Public EnEdicion As Boolean 'Si la nota está en fase de edición
     Public BorrandoNota As Boolean 'Si se está borrando la nota
     Private EliminarBoton As String 'Se utiliza para el evento de eliminar el botón de attach
+    Private MinutoAlarma As Date 'Último minuto en que tmrAlarma ha revisado las alarmas
     'Declaraciones usadas por las Alarmas
     Public Alarma_Activa As Boolean
     Public Alarma_Sonido As Boolean
@@ -345,15 +346,14 @@ Public Class frm_Nota
     Private Sub ToolStripButtonNegrita_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonNegrita.Click
         Dim vFontStyle As FontStyle
         ' SelectionFont is Nothing when the selection mixes several fonts, so the button does
-        ' nothing then. The new font gets a single style, so toggling one style drops any others,
-        ' such as bold and italic together.
+        ' nothing then. Only this button's style is toggled; the others stay.
         If Not (RichTextBox1.SelectionFont Is Nothing) Then
             Dim fuente As Font
             fuente = RichTextBox1.SelectionFont
             If RichTextBox1.SelectionFont.Bold Then
-                vFontStyle = FontStyle.Regular
+                vFontStyle = fuente.Style And Not FontStyle.Bold
             Else
-                vFontStyle = FontStyle.Bold
+                vFontStyle = fuente.Style Or FontStyle.Bold
             End If
             RichTextBox1.SelectionFont = New Font(fuente.FontFamily, fuente.Size, vFontStyle)
         End If
@@ -365,9 +365,9 @@ Public Class frm_Nota
             Dim fuente As Font
             fuente = RichTextBox1.SelectionFont
             If RichTextBox1.SelectionFont.Italic Then
-                vFontStyle = FontStyle.Regular
+                vFontStyle = fuente.Style And Not FontStyle.Italic
             Else
-                vFontStyle = FontStyle.Italic
+                vFontStyle = fuente.Style Or FontStyle.Italic
             End If
             RichTextBox1.SelectionFont = New Font(fuente.FontFamily, fuente.Size, vFontStyle)
         End If
@@ -379,9 +379,9 @@ Public Class frm_Nota
             Dim fuente As Font
             fuente = RichTextBox1.SelectionFont
             If RichTextBox1.SelectionFont.Underline Then
-                vFontStyle = FontStyle.Regular
+                vFontStyle = fuente.Style And Not FontStyle.Underline
             Else
-                vFontStyle = FontStyle.Underline
+                vFontStyle = fuente.Style Or FontStyle.Underline
             End If
             RichTextBox1.SelectionFont = New Font(fuente.FontFamily, fuente.Size, vFontStyle)
         End If
@@ -393,9 +393,9 @@ Public Class frm_Nota
             Dim fuente As Font
             fuente = RichTextBox1.SelectionFont
             If RichTextBox1.SelectionFont.Strikeout Then
-                vFontStyle = FontStyle.Regular
+                vFontStyle = fuente.Style And Not FontStyle.Strikeout
             Else
-                vFontStyle = FontStyle.Strikeout
+                vFontStyle = fuente.Style Or FontStyle.Strikeout
             End If
             RichTextBox1.SelectionFont = New Font(fuente.FontFamily, fuente.Size, vFontStyle)
         End If
@@ -759,16 +759,10 @@ Public Class frm_Nota
 
         'Arrastra y suelta texto dentro de una Nota
         If e.Data.GetDataPresent(DataFormats.Text) Then
-            'Captura el punto de inserción
-            Dim pos As Integer = RichTextBox1.SelectionStart
-            'Almacena el texto que queda al final de la posición del cursor
-            Dim RestoTexto As String = RichTextBox1.Text.Substring(pos)
-            'Redimensiona el texto hasta la posición del cursor
-            RichTextBox1.Text = RichTextBox1.Text.Substring(0, pos)
-            'Inserta el texto arrastrado
-            RichTextBox1.Text = RichTextBox1.Text + e.Data.GetData(DataFormats.Text).ToString
-            'Inserta el resto del texto
-            RichTextBox1.Text = RichTextBox1.Text + RestoTexto
+            'Captura el punto de inserción: el carácter bajo el punto donde se suelta
+            RichTextBox1.Select(RichTextBox1.GetCharIndexFromPosition(RichTextBox1.PointToClient(New Point(e.X, e.Y))), 0)
+            'Inserta el texto arrastrado, sin tocar el formato del resto de la nota
+            RichTextBox1.SelectedText = e.Data.GetData(DataFormats.Text).ToString
         End If
     End Sub
 
@@ -841,7 +835,11 @@ Public Class frm_Nota
             SplitContainer1.SplitterDistance = Posicion
         End If
         Botones = Botones + 1
-        ' The name is the key EliminarToolStripMenuItem_Click uses to find the button to remove.
+        ' The name is the key EliminarToolStripMenuItem_Click uses to find the button to remove,
+        ' so it skips the names still in use after an earlier button was removed.
+        While SplitContainer1.Panel2.Controls.ContainsKey("attach" & Botones)
+            Botones = Botones + 1
+        End While
         bt.Name = "attach" & Botones
         bt.Image = miIcon
         bt.Location = New Point(Izda, Altura)
@@ -898,8 +896,9 @@ Public Class frm_Nota
         'Elimina el atachment según el control que tiene asignado el manú contextual
         For Each ctl As Control In SplitContainer1.Panel2.Controls
             If ctl.Name = EliminarBoton Then
-                Controls.Remove(ctl)
+                SplitContainer1.Panel2.Controls.Remove(ctl)
                 ctl.Dispose()
+                Exit For
             End If
         Next
         ' Lay out the remaining buttons again so the gap left by the removed one closes and the
@@ -1067,11 +1066,15 @@ Public Class frm_Nota
     End Sub
 
     Private Sub tmrAlarma_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrAlarma.Tick
-        If Alarma_Activa = True Then
+        ' The timer ticks about once a second, on no fixed second: the alarms are checked at the
+        ' first tick of each minute, and the other ticks of that minute do nothing.
+        Dim Minuto As Date = Now
+        Minuto = Minuto.AddTicks(-(Minuto.Ticks Mod TimeSpan.TicksPerMinute))
+        If Alarma_Activa = True And Minuto <> MinutoAlarma Then
+            MinutoAlarma = Minuto
             'Si se ha fijado que la alaram sólo salta una vez
-            If Alarma_UnaVez = True And FechaHora.Hour = Now.Hour And FechaHora.Minute = Now.Minute And Now.Second = 0 Then
-                ' For a one-time alarm only the hour and minute of FechaHora are compared. The
-                ' date part is not used.
+            If Alarma_UnaVez = True And FechaHora.Date = Minuto.Date And FechaHora.Hour = Minuto.Hour And FechaHora.Minute = Minuto.Minute Then
+                ' A one-time alarm goes off on the date of FechaHora, at its hour and minute.
                 If DiaExcluido() = False Then
                     'Desactiva la Alarma para que no salga más veces
                     Alarma_Activa = False
@@ -1084,26 +1087,26 @@ Public Class frm_Nota
                 End If
             End If
             'Si se ha fijado que la alarma suena Diariamente (coincidiendo las horas)
-            If Alarma_Diaria = True And FechaHora.Hour = Now.Hour And FechaHora.Minute = Now.Minute And Now.Second = 0 Then
+            If Alarma_Diaria = True And FechaHora.Hour = Minuto.Hour And FechaHora.Minute = Minuto.Minute Then
                 If DiaExcluido() = False Then
                     DispararAlarma()
                 End If
             End If
             'Si se ha fijado que la alarma suena mensualmente
-            If Alarma_Mensual = True And FechaHora.Hour = Now.Hour And FechaHora.Minute = Now.Minute And Now.Second = 0 Then
+            If Alarma_Mensual = True And FechaHora.Hour = Minuto.Hour And FechaHora.Minute = Minuto.Minute Then
                 ' The day of the month must match exactly. An alarm set for day 31 fires only in
                 ' months that have 31 days.
-                If FechaHora.Day = Now.Day Then
+                If FechaHora.Day = Minuto.Day Then
                     If DiaExcluido() = False Then
                         DispararAlarma()
                     End If
                 End If
             End If
             'Si se ha fijado que la alarma suena anualmente
-            If Alarma_Anual = True And FechaHora.Hour = Now.Hour And FechaHora.Minute = Now.Minute And Now.Second = 0 Then
+            If Alarma_Anual = True And FechaHora.Hour = Minuto.Hour And FechaHora.Minute = Minuto.Minute Then
                 ' Day and month must both match. An alarm set for 29 February fires only in leap
                 ' years.
-                If FechaHora.Day = Now.Day And FechaHora.Month = Now.Month Then
+                If FechaHora.Day = Minuto.Day And FechaHora.Month = Minuto.Month Then
                     If DiaExcluido() = False Then
                         DispararAlarma()
                     End If

@@ -431,7 +431,8 @@ Public Class frm_config
             My.Settings.IniciarConWin = True
         Else
             'Registramos en la configuraion la elimivacion al registro
-            Clave_Registro.DeleteValue(Application.ProductName)
+            Clave_Registro.DeleteValue(Application.ProductName, False)
+            Clave_Registro.Close()
             My.Settings.IniciarConWin = False
         End If
         My.Settings.Save()
@@ -655,10 +656,11 @@ Public Class frm_config
                 ' handler, which writes ImagenFondoPanelNotasLayout, and those lines then read it.
                 ' For example, picking index 6 stores Stretch.
                 cmbAjusteImagenFondoPanelNotas.Text = texto
-                ' Copying gives the preview and frm_eToDo separate bitmaps.
+                ' Copying gives the preview and frm_eToDo separate bitmaps, and frees the file.
                 PictureBoxFondoPanelNotasSimulado.BackgroundImage = New Bitmap(imag)
                 PictureBoxFondoPanelNotasSimulado.BackgroundImageLayout = My.Settings.ImagenFondoPanelNotasLayout
                 frm_eToDo.BackgroundImage = New Bitmap(imag)
+                imag.Dispose()
                 frm_eToDo.BackgroundImageLayout = My.Settings.ImagenFondoPanelNotasLayout
                 If IsNothing(MdiParent) = False Then
                     CType(MdiParent, frm_eToDo).Refresh()

@@ -177,8 +177,9 @@ Public Class frm_eToDo
             NotaActual.MdiParent = Me
             NotaActual.Show()
             'Establecer las propiedades de la nota
+            Dim objStreamReader As System.Xml.XmlTextReader = Nothing
             Try
-                Dim objStreamReader As New System.Xml.XmlTextReader(RutaDatos & Replace(archivonota.Name, archivonota.Extension, "") & ".xml")
+                objStreamReader = New System.Xml.XmlTextReader(RutaDatos & Replace(archivonota.Name, archivonota.Extension, "") & ".xml")
                 ' External entities and DTDs in the file are not resolved.
                 objStreamReader.XmlResolver = Nothing
                 Dim x As New XmlSerializer(GetType(PropiedadesNota))
@@ -219,6 +220,7 @@ Public Class frm_eToDo
 
                 objStreamReader.Close()
             Catch ex As Exception
+                If objStreamReader IsNot Nothing Then objStreamReader.Close()
             End Try
 
 
@@ -332,6 +334,8 @@ Public Class frm_eToDo
                 End If
         End Select
 
+        ' The image shown until now is this form's own copy: it is released as the new one replaces it.
+        If Me.BackgroundImage IsNot Nothing Then Me.BackgroundImage.Dispose()
         Me.BackgroundImage = Imagen
         Me.BackgroundImageLayout = My.Settings.ImagenFondoPanelNotasLayout
     End Sub

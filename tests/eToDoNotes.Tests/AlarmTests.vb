@@ -73,10 +73,10 @@ Public Class AlarmTests
         Dim principal As frm_eToDo = AbrirPrincipal()
         Try
             Dim notas As New List(Of frm_Nota)
-            For i As Integer = 1 To 3
+            For i As Integer = 1 To 4
                 notas.Add(NuevaNota(principal))
             Next
-            ' The alarms go off at second 0 of the first minute at least 10 s away, past setting and saving them.
+            ' The alarms are for the first whole minute at least 10 s away, past setting and saving them.
             Dim pronto As Date = Date.Now.AddSeconds(10)
             Dim cuando As New Date(((pronto.Ticks + TimeSpan.TicksPerMinute - 1) \ TimeSpan.TicksPerMinute) * TimeSpan.TicksPerMinute, DateTimeKind.Local)
             Run(Sub()
@@ -89,7 +89,7 @@ Public Class AlarmTests
                         n.FechaHora = cuando
                     Next
                     ' 1: daily, with a repeated sound and a program; 2: once; 3: daily, but not on
-                    ' this weekday.
+                    ' this weekday; 4: once, the next day.
                     With notas(0)
                         .Alarma_Diaria = True
                         .Alarma_Sonido = True : .Alarma_Arch_Sonido = "/tmp/alarma.mp3" : .Alarma_Sonido_Repetir = True
@@ -97,17 +97,21 @@ Public Class AlarmTests
                     End With
                     notas(1).Alarma_UnaVez = True
                     notas(2).Alarma_Diaria = True
+                    notas(3).Alarma_UnaVez = True : notas(3).FechaHora = cuando.AddDays(1)
                     CallByName(notas(2), "Alarma_" & {"Domingo", "Lunes", "Martes", "Miercoles", "Jueves", "Viernes", "Sabado"}(cuando.DayOfWeek), CallType.Let, False)
                     For Each n As frm_Nota In notas
                         n.ToolStripButtonAceptar.PerformClick()
                     Next
                 End Sub)
-            While Date.Now < cuando
+            ' The timer's ticks need not fall on second 0: the first one in the minute sets them off, and
+            ' no later one does again.
+            While Date.Now < cuando.AddSeconds(1)
                 Threading.Thread.Sleep(20)
             End While
             Dim alarmas As List(Of frm_Alarma_Nota) = Nothing
             Run(Sub()
                     For Each n As frm_Nota In notas
+                        Raise(n, "tmrAlarma_Tick")
                         Raise(n, "tmrAlarma_Tick")
                     Next
                     alarmas = Application.OpenForms.OfType(Of frm_Alarma_Nota)().ToList()

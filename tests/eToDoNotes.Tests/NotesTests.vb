@@ -131,12 +131,18 @@ Public Class NotesTests
                     Assert.Equal("uno dos", rtb.Text)
                     nota.ToolStripButtonRehacer.PerformClick()
                     Assert.Equal("uno dos tres", rtb.Text)
+                    ' Text dropped on a word goes in before it; the note keeps its formatting.
+                    Dim punto As Point = rtb.PointToScreen(rtb.GetPositionFromCharIndex(4))
+                    Raise(nota, "RichTextBox1_DragDrop", New DragEventArgs(New DataObject(DataFormats.Text, "y "), 0, punto.X + 1, punto.Y + 1, DragDropEffects.Copy, DragDropEffects.Copy))
+                    Assert.Equal("uno y dos tres", rtb.Text)
+                    rtb.Select(0, 3)
+                    Assert.True(rtb.SelectionFont.Italic And rtb.SelectionFont.Strikeout)
                     Clipboard.Clear()
                 End Sub)
             ' What is not text is not pasted.
             Dim shown = Answering(DialogResult.OK, Sub() nota.PegarToolStripMenuItem.PerformClick())
             Assert.Equal({eToDo_Notes.My.Resources.StringResources.frm_Nota_TEXTO_NoCopiar}, shown)
-            Assert.Equal("uno dos tres", nota.RichTextBox1.Text)
+            Assert.Equal("uno y dos tres", nota.RichTextBox1.Text)
         Finally
             CerrarPrincipal()
         End Try
@@ -189,6 +195,7 @@ Public Class NotesTests
         Dim primero As String = Archivo("primero.txt", "1")
         Dim segundo As String = Archivo("segundo.txt", "2")
         Dim tercero As String = Archivo("tercero.txt", "3")
+        Dim cuarto As String = Archivo("cuarto.txt", "4")
         Dim principal As frm_eToDo = AbrirPrincipal()
         Try
             Dim nota As frm_Nota = NuevaNota(principal)
@@ -219,6 +226,13 @@ Public Class NotesTests
             Assert.Equal({segundo, tercero}, botones.Cast(Of Control).Select(Function(b) CStr(b.Tag)))
             Assert.Equal({Point.Empty, New Point(80, 0)}, botones.Cast(Of Control).Select(Function(b) b.Location))
             Assert.Equal(altos(0) + 50, nota.Height)
+            ' A button added after a removal is removed alone.
+            Run(Sub()
+                    Soltar(nota, cuarto)
+                    Raise(botones(2), "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 1, 1, 0))
+                    nota.EliminarToolStripMenuItem.PerformClick()
+                End Sub)
+            Assert.Equal({segundo, tercero}, botones.Cast(Of Control).Select(Function(b) CStr(b.Tag)))
         Finally
             CerrarPrincipal()
         End Try
