@@ -218,8 +218,8 @@ Public Class frm_eToDo
                 NotaActual.Alarma_Opacidad = PropiedadesNota.Alarma_Opacidad
                 NotaActual.FechaHora = PropiedadesNota.FechaHora
 
-                objStreamReader.Close()
             Catch ex As Exception
+            Finally
                 If objStreamReader IsNot Nothing Then objStreamReader.Close()
             End Try
 
