@@ -39,7 +39,7 @@ Public Class frm_Evaluacion
         ProgressBar1.Value = DiasRestantes
     End Sub
 
-    Private Sub btnRegistrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnComprar.Click
+    Private Sub btnComprar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnComprar.Click
         Me.TopMost = False
         Process.Start("http://vendor.example/software/eToDo-Notes")
     End Sub

@@ -239,7 +239,7 @@ Public Class frm_Nota
         End If
     End Sub
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub frm_Nota_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left And Me.WindowState <> FormWindowState.Maximized Then
             ResizeForm(resizeDir)
             ' This runs after ResizeForm has returned, so the saved size and position are the
@@ -278,7 +278,7 @@ Public Class frm_Nota
 
     End Sub
 
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub frm_Nota_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If (e.Location.X < BorderWidth And e.Location.Y < BorderWidth) Then
             resizeDir = ResizeDirection.TopLeft
         ElseIf (e.Location.X < BorderWidth And e.Location.Y > Me.Height - BorderWidth) Then
@@ -672,7 +672,7 @@ Public Class frm_Nota
         xmlDoc.Save(RutaDatos & CStr(Me.Tag) & "-attach.xml")
     End Sub
 
-    Private Sub ToolStrip1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ToolStripTiposLetras.MouseMove
+    Private Sub ToolStripTiposLetras_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ToolStripTiposLetras.MouseMove
         'Cursor tipo flecha
         Me.Cursor = Cursors.Default
     End Sub

@@ -577,13 +577,13 @@ Public Class frm_config
     Private Sub cmbImagenFondoPanelNotas_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbImagenFondoPanelNotas.SelectedIndexChanged
         Dim imag As System.Drawing.Bitmap = Nothing
         Dim layout As ImageLayout
-        Dim bool As Boolean
+        Dim SinImagen As Boolean
         ' Used as the layout text when no image is shown.
         Dim texto As String = My.Resources.StringResources.frm_Config_TEXTO_Ninguno
         Select Case cmbImagenFondoPanelNotas.SelectedIndex
             Case 0 'ninguna
                 ' Only index 0 clears the background. Every other index sets an image.
-                bool = True
+                SinImagen = True
             Case 1 'estuco
                 imag = New Bitmap(My.Resources.interno_fondo1)
                 layout = ImageLayout.Tile
@@ -644,7 +644,7 @@ Public Class frm_config
                 layout = My.Settings.ImagenFondoPanelNotasLayout
         End Select
         Try
-            If bool = False Then
+            If SinImagen = False Then
                 Select Case layout
                     Case ImageLayout.Center : texto = My.Resources.StringResources.frm_Config_TEXTO_Centrar
                     Case ImageLayout.None : texto = My.Resources.StringResources.frm_Config_TEXTO_Ninguno

@@ -63,7 +63,7 @@ Public Class frm_eToDo
         End If
     End Sub
 
-    Private Sub frmPrincipal_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_eToDo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Hidden with zero opacity while the licence dialog runs and notes load, so nothing
         ' flashes. The real opacity is restored at the end of Load.
         Me.Visible = False
