@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Xml.Serialization
 Imports WMPLib
 
-''' <summary>Jobs 11 and 12: a note's alarm settings and the alarm going off.</summary>
+''' <summary>A note's alarm settings and the alarm going off.</summary>
 Public Class AlarmTests
 
     Private Shared ReadOnly Property Reproductor As WindowsMediaPlayer

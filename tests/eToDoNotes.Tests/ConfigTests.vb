@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Microsoft.Win32
 
-''' <summary>Jobs 13 and 14: the settings dialog saves each option and applies it; languages.</summary>
+''' <summary>The settings dialog saves each option and applies it; languages.</summary>
 Public Class ConfigTests
 
     ''' <summary>Opens the settings from the main window's toolbar and works in it.</summary>

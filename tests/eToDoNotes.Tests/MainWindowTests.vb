@@ -1,4 +1,4 @@
-''' <summary>Jobs 2, 3, 15 and 17: tray help, the main window in the tray, About, links.</summary>
+''' <summary>Tray help, the main window in the tray, About, links.</summary>
 Public Class MainWindowTests
 
     <Fact>

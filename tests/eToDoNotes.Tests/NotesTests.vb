@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Jobs 4 to 10: notes made, saved, loaded, formatted, with images and attachments, deleted.</summary>
+''' <summary>Notes made, saved, loaded, formatted, with images and attachments, deleted.</summary>
 Public Class NotesTests
 
     Private Shared Function Archivo(ByVal nombre As String, ByVal contenido As String) As String

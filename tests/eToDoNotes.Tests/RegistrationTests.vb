@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 
-''' <summary>Job 16: the registration wizard, opened from the tray menu; the licence stays in trial.</summary>
+''' <summary>The registration wizard, opened from the tray menu; the licence stays in trial.</summary>
 Public Class RegistrationTests
 
     <Fact>

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Microsoft.Win32
 
-''' <summary>Job 1: the trial check, through the program's own start and ComprobarEstado.</summary>
+''' <summary>The trial check, through the program's own start and ComprobarEstado.</summary>
 Public Class TrialTests
 
     Private Shared ReadOnly Prot As New clsProteccion
