@@ -12,7 +12,7 @@ Public Class frm_Evaluacion
     End Sub
 
     Private Sub frm_Evaluacion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Icon = My.Resources.Resources.eToDo
+        Me.Icon = My.Resources.eToDo
         ' 217 cuts off btnCerrar at y 217; the height is then fitted to the client area, whatever
         ' the height of the window's frame: while counting down it ends below Activar and hides
         ' Cerrar; with a message the timer stays off, so the form grows to reveal Cerrar as the
@@ -30,7 +30,7 @@ Public Class frm_Evaluacion
             Timer1.Enabled = False
             Me.Height += btnCerrar.Bottom + 4 - Me.ClientSize.Height
         End If
-        ProgressBar1.Maximum = 15
+        ProgressBar1.Maximum = DiasPrueba
         ProgressBar1.Minimum = 0
         ProgressBar1.Style = ProgressBarStyle.Continuous
         ProgressBar1.ForeColor = Color.Red

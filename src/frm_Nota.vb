@@ -433,9 +433,7 @@ Public Class frm_Nota
                 Exit Sub
             Else
                 Try
-                    Dim VarImagen As String
-                    VarImagen = OpenFileDialog1.FileName
-                    InsertarImagen(VarImagen)
+                    InsertarImagen(OpenFileDialog1.FileName)
                 Catch ex As Exception
                 End Try
             End If
@@ -951,7 +949,7 @@ Public Class frm_Nota
 
     Private Sub ReorganizarAttach()
         'Variables de posición
-        Dim posX As Integer = 0, posY As Integer = 0, Posicion As Integer, Botones As Integer = 0, Ancho As Integer = 80, Alto As Integer = 50
+        Dim posX As Integer = 0, posY As Integer = 0, Posicion As Integer, Ancho As Integer = 80, Alto As Integer = 50
         'Ahora, ubica los botones con la posición que les corresponde según el anterior orden
         'Redimensiona el alto de la Nota (ya que se considera que se le han quitado todos los botones)
         Me.Height = Me.Height - AltoAttach

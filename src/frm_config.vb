@@ -232,8 +232,7 @@ Public Class frm_config
         FontDialog1.Font = lblTextoEjemplo.Font
         FontDialog1.ShowApply = True
         ' The preview and the setting change only on OK. Cancel leaves both as they were.
-        Dim dialog As DialogResult = FontDialog1.ShowDialog
-        If dialog = Windows.Forms.DialogResult.OK Then
+        If FontDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             lblTextoEjemplo.Font = FontDialog1.Font
             My.Settings.FuenteNota = FontDialog1.Font
             My.Settings.Save()
@@ -273,7 +272,7 @@ Public Class frm_config
     Private Sub btnFuenteColoresOriginales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFuenteColoresOriginales.Click
         ' MessageBoxDefaultButton.Button2 makes No the default, so pressing Enter does not reset
         ' anything.
-        Dim pulso As MsgBoxResult = _
+        Dim pulso As DialogResult = _
         MessageBox.Show(My.Resources.StringResources.frm_Config_TEXTO_Desea_restaurar_el_tipo_de_letra & vbCrLf & My.Resources.StringResources.frm_Config_TEXTO_Perderá_las_personalizaciones, My.Resources.StringResources.frm_Config_TEXTO_Valores_por_defecto, _
             MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If pulso = Windows.Forms.DialogResult.Yes Then
@@ -496,7 +495,7 @@ Public Class frm_config
             frm_eToDo.BackgroundImage = New Bitmap(camino)
             frm_eToDo.BackgroundImageLayout = My.Settings.ImagenFondoPanelNotasLayout
             If IsNothing(MdiParent) = False Then
-                CType(MdiParent, frm_eToDo).Refresh()
+                MdiParent.Refresh()
             End If
             My.Settings.UltimoDirectorioImagenFondo = System.IO.Path.GetDirectoryName(camino)
             My.Settings.Save()
@@ -549,7 +548,7 @@ Public Class frm_config
     End Sub
 
     Private Sub btnColoresPralOriginales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColoresPralOriginales.Click
-        Dim pulso As MsgBoxResult = _
+        Dim pulso As DialogResult = _
         MessageBox.Show(My.Resources.StringResources.frm_Config_TEXTO_Desea_restaurar_los_colores_predeterminados_del_panel, My.Resources.StringResources.frm_Config_TEXTO_Valores_por_defecto, _
             MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If pulso = Windows.Forms.DialogResult.Yes Then
@@ -663,14 +662,14 @@ Public Class frm_config
                 imag.Dispose()
                 frm_eToDo.BackgroundImageLayout = My.Settings.ImagenFondoPanelNotasLayout
                 If IsNothing(MdiParent) = False Then
-                    CType(MdiParent, frm_eToDo).Refresh()
+                    MdiParent.Refresh()
                 End If
             Else
                 cmbAjusteImagenFondoPanelNotas.Text = My.Resources.StringResources.frm_Config_TEXTO_Ninguno
                 PictureBoxFondoPanelNotasSimulado.BackgroundImage = Nothing
                 frm_eToDo.BackgroundImage = Nothing
                 If IsNothing(MdiParent) = False Then
-                    CType(MdiParent, frm_eToDo).Refresh()
+                    MdiParent.Refresh()
                 End If
             End If
         Catch ex As Exception

@@ -154,7 +154,6 @@ Public Class frm_eToDo
         End If
 
         'Comprobar directorios configuración
-        Dim IdArchivo As Integer = 0
         Dim DI As New System.IO.DirectoryInfo(RutaDatos)
         Dim ArchivosNotas() As System.IO.FileInfo
         Dim archivonota As System.IO.FileInfo
@@ -229,7 +228,6 @@ Public Class frm_eToDo
             '---- Attachments
             Dim docDocument As New Xml.XmlDocument
             docDocument.XmlResolver = Nothing
-            Dim configList As New Collections.ArrayList
 
             Try
                 ' If the attachments file is missing or bad, the document stays empty and the loop
@@ -372,7 +370,6 @@ Public Class frm_eToDo
     End Sub
 
     Private Sub ToolStripButtonNuevaNota_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonNuevaNota.Click
-        Dim IdArchivo As Integer = 0
 
         'Obtengo el id disponible
         Dim FormUtilizado(Me.MdiChildren.Length - 1) As Integer

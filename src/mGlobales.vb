@@ -7,7 +7,7 @@ Module mGlobales
     Public AplicacionRegistradaNombre As String
 
     ' RUTA DE DATOS
-    Public RutaDatos As String = (Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\eToDo\")
+    Public RutaDatos As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\eToDo\"
 
     ''' <summary>
     ''' Length of the trial period in days. It is a Const, so changing it needs a rebuild.
